@@ -1,0 +1,278 @@
+Imports System.Net.NetworkInformation
+
+Partial Public Class MainForm
+    Inherits System.Windows.Forms.Form
+
+    Private WithEvents mPing As Ping
+
+#Region "Tooltipps"
+    Private Function SetTooltipsEnabled(ByVal Bool As Boolean)
+        If Bool = True Then
+            ToolTip.Active = True
+            My.Forms.Speicherort.ToolTipFolder.Active = True
+            My.Forms.Changelog.ToolTipChangelog.Active = True
+            Tooltipps = True
+            PictureBoxTooltip.Image = My.Resources.comment_delete
+        Else
+            ToolTip.Active = False
+            My.Forms.Speicherort.ToolTipFolder.Active = False
+            My.Forms.Changelog.ToolTipChangelog.Active = False
+            Tooltipps = False
+            PictureBoxTooltip.Image = My.Resources.comment_add
+        End If
+        Return True
+    End Function
+#End Region
+
+#Region "Cardreader and Provider"
+    Private Function PopulateSelectors(ByVal Index0Cardreader0 As Integer, ByVal Index0Cardreader1 As Integer, ByVal IndexCardreaderUSB As Integer, ByVal IndexProvider1 As Integer, ByVal IndexProvider2 As Integer)
+        ComboBoxCardreader0Device.Items.Clear()
+        ComboBoxCardreader0Device.Items.Add(CardreaderUse)
+        ComboBoxCardreader0Device.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxCardreader0Device.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxCardreader0Device.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxCardreader0Device.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxCardreader0Device.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxCardreader0Device.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxCardreader0Device.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxCardreader0Device.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxCardreader0Device.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxCardreader0Device.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxCardreader0Device.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxCardreader0Device.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxCardreader0Device.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxCardreader0Device.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxCardreader0Device.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxCardreader0Device.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxCardreader0Device.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxCardreader0Device.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxCardreader0Device.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxCardreader0Device.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxCardreader0Device.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxCardreader0Device.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxCardreader0Device.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxCardreader0Device.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxCardreader0Device.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxCardreader0Device.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxCardreader0Device.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxCardreader0Device.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxCardreader0Device.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxCardreader0Device.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxCardreader0Device.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxCardreader0Device.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxCardreader0Device.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxCardreader0Device.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxCardreader0Device.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxCardreader0Device.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxCardreader0Device.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxCardreader1Device.Items.Clear()
+        ComboBoxCardreader1Device.Items.Add(CardreaderUse)
+        ComboBoxCardreader1Device.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxCardreader1Device.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxCardreader1Device.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxCardreader1Device.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxCardreader1Device.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxCardreader1Device.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxCardreader1Device.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxCardreader1Device.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxCardreader1Device.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxCardreader1Device.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxCardreader1Device.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxCardreader1Device.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxCardreader1Device.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxCardreader1Device.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxCardreader1Device.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxCardreader1Device.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxCardreader1Device.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxCardreader1Device.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxCardreader1Device.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxCardreader1Device.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxCardreader1Device.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxCardreader1Device.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxCardreader1Device.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxCardreader1Device.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxCardreader1Device.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxCardreader1Device.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxCardreader1Device.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxCardreader1Device.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxCardreader1Device.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxCardreader1Device.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxCardreader1Device.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxCardreader1Device.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxCardreader1Device.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxCardreader1Device.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxCardreader1Device.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxCardreader1Device.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxCardreader1Device.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxCardreaderUSBDevice.Items.Clear()
+        ComboBoxCardreaderUSBDevice.Items.Add(CardreaderUse)
+        ComboBoxCardreaderUSBDevice.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxCardreaderUSBDevice.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxCardreaderUSBDevice.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxCardreaderUSBDevice.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxCardreaderUSBDevice.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxCardreaderUSBDevice.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxCardreaderUSBDevice.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxCardreaderUSBDevice.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxCardreaderUSBDevice.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxCardreaderUSBDevice.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxCardreaderUSBDevice.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxCardreaderUSBDevice.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxCardreaderUSBDevice.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxCardreaderUSBDevice.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxCardreaderUSBDevice.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxCardreaderUSBDevice.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxCardreaderUSBDevice.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxCardreaderUSBDevice.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxCardreaderUSBDevice.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxCardreaderUSBDevice.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxCardreaderUSBDevice.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxCardreaderUSBDevice.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxCardreaderUSBDevice.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxCardreaderUSBDevice.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxCardreaderUSBDevice.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxCardreaderUSBDevice.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxCardreaderUSBDevice.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxCardreaderUSBDevice.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxCardreaderUSBDevice.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxCardreaderUSBDevice.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxCardreaderUSBDevice.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxCardreaderUSBDevice.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxCardreaderUSBDevice.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxCardreaderUSBDevice.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxCardreaderUSBDevice.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxCardreaderUSBDevice.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxCardreaderUSBDevice.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxCardreaderUSBDevice.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxCardreaderUSBDevice.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxCardreaderUSBDevice.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxCardreaderUSBDevice.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxCardreaderUSBDevice.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxCardreader0Device.SelectedIndex = Index0Cardreader0
+        ComboBoxCardreader1Device.SelectedIndex = Index0Cardreader1
+        ComboBoxCardreaderUSBDevice.SelectedIndex = IndexCardreaderUSB
+        ComboBoxNLine1Provider.Items.Clear()
+        ComboBoxNLine1Provider.Items.Add(ProviderChoose)
+        ComboBoxNLine1Provider.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxNLine1Provider.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxNLine1Provider.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxNLine1Provider.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxNLine1Provider.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxNLine1Provider.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxNLine1Provider.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxNLine1Provider.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxNLine1Provider.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxNLine1Provider.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxNLine1Provider.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxNLine1Provider.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxNLine1Provider.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxNLine1Provider.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxNLine1Provider.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxNLine1Provider.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxNLine1Provider.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxNLine1Provider.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxNLine1Provider.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxNLine1Provider.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxNLine1Provider.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxNLine1Provider.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxNLine1Provider.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxNLine1Provider.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxNLine1Provider.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxNLine1Provider.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxNLine1Provider.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxNLine1Provider.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxNLine1Provider.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxNLine1Provider.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxNLine1Provider.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxNLine1Provider.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxNLine1Provider.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxNLine1Provider.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxNLine1Provider.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxNLine1Provider.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxNLine1Provider.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxNLine1Provider.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxNLine1Provider.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxNLine1Provider.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxNLine1Provider.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxNLine2Provider.Items.Clear()
+        ComboBoxNLine2Provider.Items.Add(ProviderChoose)
+        ComboBoxNLine2Provider.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxNLine2Provider.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxNLine2Provider.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxNLine2Provider.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxNLine2Provider.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxNLine2Provider.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxNLine2Provider.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxNLine2Provider.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxNLine2Provider.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxNLine2Provider.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxNLine2Provider.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxNLine2Provider.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxNLine2Provider.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxNLine2Provider.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxNLine2Provider.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxNLine2Provider.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxNLine2Provider.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxNLine2Provider.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxNLine2Provider.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxNLine2Provider.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxNLine2Provider.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxNLine2Provider.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxNLine2Provider.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxNLine2Provider.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxNLine2Provider.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxNLine2Provider.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxNLine2Provider.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxNLine2Provider.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxNLine2Provider.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxNLine2Provider.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxNLine2Provider.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxNLine2Provider.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxNLine2Provider.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxNLine2Provider.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxNLine2Provider.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxNLine2Provider.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxNLine2Provider.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxNLine2Provider.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxNLine2Provider.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxNLine2Provider.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxNLine2Provider.Items.Add(ResourceStrings.GetString(""))
+        ComboBoxNLine1Provider.SelectedIndex = IndexProvider1
+        ComboBoxNLine2Provider.SelectedIndex = IndexProvider2
+        Return True
+    End Function
+#End Region
+
+#Region "Pings"
+    Public Function PingHost(ByVal TP_Host5 As String)
+        _retryCount += 1
+        mPing = New Ping
+        mUserToken = Guid.NewGuid.ToByteArray
+        mTimeOut = 1500
+        mHost = TP_Host5
+        mPing.SendAsync(mHost, mTimeOut, mUserToken)
+        ToolStripProgressBar.Value += 10
+        Return True
+    End Function
+#End Region
+
+    Private Sub OnPingCompleted(ByVal sender As Object, ByVal e As PingCompletedEventArgs) Handles mPing.PingCompleted
+        Dim s As String = ResourceStrings.GetString("")
+        Dim myReply As PingReply = e.Reply
+        Try
+            Select Case myReply.Status
+                Case IPStatus.Success
+                    s = myReply.Address.ToString
+                    Exit Select
+                Case Else
+                    s = myReply.Status.ToString
+                    Exit Select
+            End Select
+            mSuccess = True
+            _currentIp = s
+        Catch ex As Exception
+            mSuccess = False
+        End Try
+    End Sub
+
+End Class
