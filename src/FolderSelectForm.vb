@@ -14,7 +14,7 @@ Public Class FolderSelectForm
         ' Setzt den Folder um
         If FolderBrowserDialogFolder.ShowDialog() = DialogResult.OK Then
             TextBoxFolder.Text = FolderBrowserDialogFolder.SelectedPath
-            FormOscamConfigCreator.ConfigPath = FolderBrowserDialogFolder.SelectedPath
+            My.Forms.MainForm.ConfigPath = FolderBrowserDialogFolder.SelectedPath
         End If
     End Sub
 End Class

@@ -9,16 +9,16 @@ Partial Public Class MainForm
     Private Function SetTooltipsEnabled(ByVal Bool As Boolean)
         If Bool = True Then
             ToolTip.Active = True
-            My.Forms.Speicherort.ToolTipFolder.Active = True
-            My.Forms.Changelog.ToolTipChangelog.Active = True
+            My.Forms.FolderSelectForm.ToolTipFolder.Active = True
+            My.Forms.ChangelogForm.ToolTipChangelog.Active = True
             Tooltipps = True
-            PictureBoxTooltip.Image = My.Resources.comment_delete
+            PictureBoxTooltip.Image = My.Resources.ImageResources.comment_delete
         Else
             ToolTip.Active = False
-            My.Forms.Speicherort.ToolTipFolder.Active = False
-            My.Forms.Changelog.ToolTipChangelog.Active = False
+            My.Forms.FolderSelectForm.ToolTipFolder.Active = False
+            My.Forms.ChangelogForm.ToolTipChangelog.Active = False
             Tooltipps = False
-            PictureBoxTooltip.Image = My.Resources.comment_add
+            PictureBoxTooltip.Image = My.Resources.ImageResources.comment_add
         End If
         Return True
     End Function

@@ -4,8 +4,7 @@ Imports System.IO
 Partial Public Class MainForm
     Inherits System.Windows.Forms.Form
 
-    Dim HintTitle, CoolstreamIP4Found, CoolstreamIP6Found, CoolstreamIP4NotFound, UpdateCheckNew, UpdateCheckOld, UpdateNoServer,
-        LoadError, LoadErrorText, LoadPartial, LoadOK, LoadErrorLine, SaveOK, SaveNothing, NewChanges, LoadActive As String
+    Dim HintTitle As String
     Private mIP As String
     Private mTry As Integer
 

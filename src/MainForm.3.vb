@@ -1406,7 +1406,7 @@ Partial Class MainForm
         '
         Me.PictureBoxGetIP.Cursor = System.Windows.Forms.Cursors.Hand
         resources.ApplyResources(Me.PictureBoxGetIP, "PictureBoxGetIP")
-        Me.PictureBoxGetIP.Image = Global.App.Shell.Resources.ImageResources.connect_disabled
+        Me.PictureBoxGetIP.Image = My.Resources.ImageResources.connect_disabled
         Me.PictureBoxGetIP.Name = "PictureBoxGetIP"
         Me.PictureBoxGetIP.TabStop = False
         '
@@ -1486,7 +1486,7 @@ Partial Class MainForm
         'PictureBoxTooltip
         '
         Me.PictureBoxTooltip.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.PictureBoxTooltip.Image = Global.App.Shell.Resources.ImageResources.comment_add
+        Me.PictureBoxTooltip.Image = My.Resources.ImageResources.comment_add
         resources.ApplyResources(Me.PictureBoxTooltip, "PictureBoxTooltip")
         Me.PictureBoxTooltip.Name = "PictureBoxTooltip"
         Me.PictureBoxTooltip.TabStop = False
@@ -1494,7 +1494,7 @@ Partial Class MainForm
         'ButtonSave
         '
         Me.ButtonSave.BackColor = System.Drawing.Color.Transparent
-        Me.ButtonSave.Image = Global.App.Shell.Resources.ImageResources.drive_disk
+        Me.ButtonSave.Image = My.Resources.ImageResources.drive_disk
         resources.ApplyResources(Me.ButtonSave, "ButtonSave")
         Me.ButtonSave.Name = "ButtonSave"
         Me.ButtonSave.UseVisualStyleBackColor = False
@@ -1502,7 +1502,7 @@ Partial Class MainForm
         'PictureBoxEnglish
         '
         Me.PictureBoxEnglish.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.PictureBoxEnglish.Image = Global.App.Shell.Resources.ImageResources.UK_icon
+        Me.PictureBoxEnglish.Image = My.Resources.ImageResources.UK_icon
         resources.ApplyResources(Me.PictureBoxEnglish, "PictureBoxEnglish")
         Me.PictureBoxEnglish.Name = "PictureBoxEnglish"
         Me.PictureBoxEnglish.TabStop = False
@@ -1510,7 +1510,7 @@ Partial Class MainForm
         'PictureBoxGerman
         '
         Me.PictureBoxGerman.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.PictureBoxGerman.Image = Global.App.Shell.Resources.ImageResources.Germyn_icon
+        Me.PictureBoxGerman.Image = My.Resources.ImageResources.Germyn_icon
         resources.ApplyResources(Me.PictureBoxGerman, "PictureBoxGerman")
         Me.PictureBoxGerman.Name = "PictureBoxGerman"
         Me.PictureBoxGerman.TabStop = False
@@ -1644,7 +1644,7 @@ Partial Class MainForm
         'PictureBoxUpdate
         '
         Me.PictureBoxUpdate.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.PictureBoxUpdate.Image = Global.App.Shell.Resources.ImageResources.arrow_refresh
+        Me.PictureBoxUpdate.Image = My.Resources.ImageResources.arrow_refresh
         resources.ApplyResources(Me.PictureBoxUpdate, "PictureBoxUpdate")
         Me.PictureBoxUpdate.Name = "PictureBoxUpdate"
         Me.PictureBoxUpdate.TabStop = False
@@ -1663,19 +1663,19 @@ Partial Class MainForm
         '
         'NeueKonfigurationToolStripMenuItem
         '
-        Me.NeueKonfigurationToolStripMenuItem.Image = Global.App.Shell.Resources.ImageResources.page
+        Me.NeueKonfigurationToolStripMenuItem.Image = My.Resources.ImageResources.page
         Me.NeueKonfigurationToolStripMenuItem.Name = "NeueKonfigurationToolStripMenuItem"
         resources.ApplyResources(Me.NeueKonfigurationToolStripMenuItem, "NeueKonfigurationToolStripMenuItem")
         '
         'KonfigurationLadenToolStripMenuItem
         '
-        Me.KonfigurationLadenToolStripMenuItem.Image = Global.App.Shell.Resources.ImageResources.folder_page
+        Me.KonfigurationLadenToolStripMenuItem.Image = My.Resources.ImageResources.folder_page
         Me.KonfigurationLadenToolStripMenuItem.Name = "KonfigurationLadenToolStripMenuItem"
         resources.ApplyResources(Me.KonfigurationLadenToolStripMenuItem, "KonfigurationLadenToolStripMenuItem")
         '
         'KonfigurationSichernToolStripMenuItem
         '
-        Me.KonfigurationSichernToolStripMenuItem.Image = Global.App.Shell.Resources.ImageResources.page_save
+        Me.KonfigurationSichernToolStripMenuItem.Image = My.Resources.ImageResources.page_save
         Me.KonfigurationSichernToolStripMenuItem.Name = "KonfigurationSichernToolStripMenuItem"
         resources.ApplyResources(Me.KonfigurationSichernToolStripMenuItem, "KonfigurationSichernToolStripMenuItem")
         '
@@ -1686,7 +1686,7 @@ Partial Class MainForm
         '
         'BeendenToolStripMenuItem
         '
-        Me.BeendenToolStripMenuItem.Image = Global.App.Shell.Resources.ImageResources.door_in
+        Me.BeendenToolStripMenuItem.Image = My.Resources.ImageResources.door_in
         Me.BeendenToolStripMenuItem.Name = "BeendenToolStripMenuItem"
         resources.ApplyResources(Me.BeendenToolStripMenuItem, "BeendenToolStripMenuItem")
         '
@@ -1698,13 +1698,13 @@ Partial Class MainForm
         '
         'ChangelogToolStripMenuItem
         '
-        Me.ChangelogToolStripMenuItem.Image = Global.App.Shell.Resources.ImageResources.page_white_text
+        Me.ChangelogToolStripMenuItem.Image = My.Resources.ImageResources.page_white_text
         Me.ChangelogToolStripMenuItem.Name = "ChangelogToolStripMenuItem"
         resources.ApplyResources(Me.ChangelogToolStripMenuItem, "ChangelogToolStripMenuItem")
         '
         'SpeicherorteToolStripMenuItem
         '
-        Me.SpeicherorteToolStripMenuItem.Image = Global.App.Shell.Resources.ImageResources.folder_wrench
+        Me.SpeicherorteToolStripMenuItem.Image = My.Resources.ImageResources.folder_wrench
         Me.SpeicherorteToolStripMenuItem.Name = "SpeicherorteToolStripMenuItem"
         resources.ApplyResources(Me.SpeicherorteToolStripMenuItem, "SpeicherorteToolStripMenuItem")
         '
@@ -1716,7 +1716,7 @@ Partial Class MainForm
         '
         'KurzanleitungToolStripMenuItem
         '
-        Me.KurzanleitungToolStripMenuItem.Image = Global.App.Shell.Resources.ImageResources.help
+        Me.KurzanleitungToolStripMenuItem.Image = My.Resources.ImageResources.help
         Me.KurzanleitungToolStripMenuItem.Name = "KurzanleitungToolStripMenuItem"
         resources.ApplyResources(Me.KurzanleitungToolStripMenuItem, "KurzanleitungToolStripMenuItem")
         '

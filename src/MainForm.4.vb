@@ -26,8 +26,8 @@ Partial Public Class MainForm
 
         My.Settings.Language = Programlanguage
         My.Settings.Tooltipps = Tooltipps
-        My.Settings.Folder = Speicherort.TextBoxFolder.Text
-        Start.Close()
+        My.Settings.Folder = FolderSelectForm.TextBoxFolder.Text
+        SplashForm.Close()
 
     End Sub
 
@@ -74,8 +74,8 @@ Partial Public Class MainForm
             ConfigPath = Application.StartupPath
         End If
 
-        Speicherort.TextBoxFolder.Text = ConfigPath
-        Speicherort.FolderBrowserDialogFolder.SelectedPath = ConfigPath
+        FolderSelectForm.TextBoxFolder.Text = ConfigPath
+        FolderSelectForm.FolderBrowserDialogFolder.SelectedPath = ConfigPath
         ResetToDefaults()
 
     End Sub

@@ -3,7 +3,7 @@ Partial Public Class MainForm
 
     Private Sub UpdateSaveTooltip(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
         Me.Opacity = 100
-        ConfigPath = My.Forms.Speicherort.TextBoxFolder.Text
+        ConfigPath = My.Forms.FolderSelectForm.TextBoxFolder.Text
         If CheckBoxFTP.Checked = True Then
         Else
             ToolTip.SetToolTip(ButtonSave, ButtonSaveTooltipp & Chr(12) & ConfigPath)
@@ -42,7 +42,7 @@ Partial Public Class MainForm
         TextBoxFTPPassword.Text = ""
         ButtonSave.Image = My.Resources.ImageResources.drive_disk
         ButtonSave.Text = ButtonSaveText
-        ToolTip.SetToolTip(ButtonSave, ButtonSaveTooltipp & Chr(12) & My.Forms.Speicherort.TextBoxFolder.Text)
+        ToolTip.SetToolTip(ButtonSave, ButtonSaveTooltipp & Chr(12) & My.Forms.FolderSelectForm.TextBoxFolder.Text)
         ''reset oscam.conf
         '[global]
         NumericUpDownCPU.Value = -1
@@ -260,7 +260,7 @@ Partial Public Class MainForm
             TextBoxFTPPassword.Enabled = False
             ButtonSave.Image = My.Resources.ImageResources.drive_disk
             ButtonSave.Text = ButtonSaveText
-            ToolTip.SetToolTip(ButtonSave, ButtonSaveTooltipp & Chr(12) & My.Forms.Speicherort.TextBoxFolder.Text)
+            ToolTip.SetToolTip(ButtonSave, ButtonSaveTooltipp & Chr(12) & My.Forms.FolderSelectForm.TextBoxFolder.Text)
         End If
 
     End Sub

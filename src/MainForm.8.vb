@@ -61,7 +61,7 @@ Partial Public Class MainForm
             ToolTip.SetToolTip(ButtonSave, ButtonSaveFTPTooltipp)
         ElseIf CheckBoxFTP.Checked = False Then
             ButtonSave.Text = ButtonSaveText
-            ToolTip.SetToolTip(ButtonSave, ButtonSaveTooltipp & " " & Speicherort.TextBoxFolder.Text)
+            ToolTip.SetToolTip(ButtonSave, ButtonSaveTooltipp & " " & FolderSelectForm.TextBoxFolder.Text)
         End If
         LabelLanguage.Text = ""
         ToolTip.SetToolTip(PictureBoxGerman, "")
@@ -261,19 +261,19 @@ Partial Public Class MainForm
         ChangelogToolStripMenuItem.Text = ""
         ChangelogToolStripMenuItem.ToolTipText = ""
 
-        Changelog.Text = ""
-        Changelog.ButtonCloseChangelog.Text = ""
-        Changelog.ToolTipChangelog.SetToolTip(Changelog.ButtonCloseChangelog, "")
+        ChangelogForm.Text = ""
+        ChangelogForm.ButtonCloseChangelog.Text = ""
+        ChangelogForm.ToolTipChangelog.SetToolTip(ChangelogForm.ButtonCloseChangelog, "")
 
         SpeicherorteToolStripMenuItem.Text = ""
         SpeicherorteToolStripMenuItem.ToolTipText = ""
 
-        Speicherort.Text = ""
-        Speicherort.ButtonSetFolder.Text = ""
-        Speicherort.ToolTipFolder.SetToolTip(Speicherort.ButtonSetFolder, "")
-        Speicherort.ButtonClose.Text = ""
-        Speicherort.ToolTipFolder.SetToolTip(Speicherort.ButtonClose, "")
-        Speicherort.ToolTipFolder.SetToolTip(Speicherort.TextBoxFolder, "" & ConfigPath)
+        FolderSelectForm.Text = ""
+        FolderSelectForm.ButtonSetFolder.Text = ""
+        FolderSelectForm.ToolTipFolder.SetToolTip(FolderSelectForm.ButtonSetFolder, "")
+        FolderSelectForm.ButtonClose.Text = ""
+        FolderSelectForm.ToolTipFolder.SetToolTip(FolderSelectForm.ButtonClose, "")
+        FolderSelectForm.ToolTipFolder.SetToolTip(FolderSelectForm.TextBoxFolder, "" & ConfigPath)
 
         'Hilfe
         HilfeToolStripMenuItem.Text = ""

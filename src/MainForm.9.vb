@@ -91,7 +91,7 @@ Partial Public Class MainForm
       ToolTip.SetToolTip(Me.ButtonSave, ButtonSaveFTPTooltipp)
     ElseIf Me.CheckBoxFTP.Checked = False Then
       Me.ButtonSave.Text = ButtonSaveText
-      ToolTip.SetToolTip(Me.ButtonSave, ButtonSaveTooltipp & "" & Speicherort.TextBoxFolder.Text)
+      ToolTip.SetToolTip(Me.ButtonSave, ButtonSaveTooltipp & "" & FolderSelectForm.TextBoxFolder.Text)
     End If
 
     'GeneralSettings
@@ -350,11 +350,11 @@ Partial Public Class MainForm
     'Tooltip
     ChangelogToolStripMenuItem.ToolTipText = ""
     ' Changelog Form
-    Changelog.Text = ""
+    ChangelogForm.Text = ""
     'ButtonClose
-    Changelog.ButtonCloseChangelog.Text = ""
+    ChangelogForm.ButtonCloseChangelog.Text = ""
     'Tooltip
-    Changelog.ToolTipChangelog.SetToolTip(Changelog.ButtonCloseChangelog, "")
+    ChangelogForm.ToolTipChangelog.SetToolTip(ChangelogForm.ButtonCloseChangelog, "")
 
     'Save paths
     'Toolstrip
@@ -363,17 +363,17 @@ Partial Public Class MainForm
     SpeicherorteToolStripMenuItem.ToolTipText = ""
 
     'Form
-    Speicherort.Text = ""
+    FolderSelectForm.Text = ""
     'Button set path
-    Speicherort.ButtonSetFolder.Text = ""
+    FolderSelectForm.ButtonSetFolder.Text = ""
     'Tooltip
-    Speicherort.ToolTipFolder.SetToolTip(Speicherort.ButtonSetFolder, "")
+    FolderSelectForm.ToolTipFolder.SetToolTip(FolderSelectForm.ButtonSetFolder, "")
     'Button close
-    Speicherort.ButtonClose.Text = ""
+    FolderSelectForm.ButtonClose.Text = ""
     'Tooltip
-    Speicherort.ToolTipFolder.SetToolTip(Speicherort.ButtonClose, "")
+    FolderSelectForm.ToolTipFolder.SetToolTip(FolderSelectForm.ButtonClose, "")
     'Tooltip textbox
-    Speicherort.ToolTipFolder.SetToolTip(Speicherort.TextBoxFolder, "" & ConfigPath)
+    FolderSelectForm.ToolTipFolder.SetToolTip(FolderSelectForm.TextBoxFolder, "" & ConfigPath)
 
     'Hilfe
     'Toolstrip

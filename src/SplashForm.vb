@@ -21,7 +21,7 @@ Public Class SplashForm
         Me.Hide()
 
         '' Initialisiert OSCAM
-        Dim Form As New MainForm
+        Dim Form As MainForm = My.Forms.MainForm
         Form.Show()
 
     End Sub
