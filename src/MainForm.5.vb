@@ -220,6 +220,7 @@ Partial Public Class MainForm
         TextBoxDVBApiUser.Text = ""
         CheckBoxDVBApiAU.Enabled = False
         TextBoxDVBApiUser.Enabled = False
+        DefaultConfigText = ReadConfigText()
     End Sub
 
     Private Sub ApplyTooltipSetting(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBoxTooltip.Click
@@ -321,6 +322,7 @@ Partial Public Class MainForm
     'writing to file
     Private Sub WriteConfigFile()
         'creating file
+        If Not ConfigPath.EndsWith(IO.Path.DirectorySeparatorChar) Then ConfigPath &= IO.Path.DirectorySeparatorChar
         CCcamSetting = New IO.StreamWriter(ConfigPath & "oscam.conf")
 
         'writing to file
