@@ -245,7 +245,7 @@ Partial Public Class MainForm
 
 #Region "Pings"
     Public Function PingHost(ByVal TP_Host5 As String)
-        _retryCount += 1
+        mTry += 1
         mPing = New Ping
         mUserToken = Guid.NewGuid.ToByteArray
         mTimeOut = 1500
@@ -268,8 +268,8 @@ Partial Public Class MainForm
                     s = myReply.Status.ToString
                     Exit Select
             End Select
-            mSuccess = True
-            _currentIp = s
+            mSuccess = (myReply.Status = IPStatus.Success)
+            mIP = s
         Catch ex As Exception
             mSuccess = False
         End Try
