@@ -1,0 +1,40 @@
+''' <summary>
+''' The update server is reached by its fixed host name, which the run's hosts entry points at 127.0.0.1;
+''' a plain HTTP server there serves the two-line file.
+''' </summary>
+Public Class UpdateTests
+
+    Private Function Check(ByVal Form As MainForm, ByVal Answer As DialogResult) As Ui.Shown
+        Return Ui.Answering(Sub() Ui.Click(Form.PictureBoxUpdate), Answer)(0)
+    End Function
+
+    <Fact>
+    Public Sub ANewerVersionIsOfferedAndTheSameIsNot()
+        Dim Served As String = Ui.NewFolder()
+        Dim Server = Process.Start(New ProcessStartInfo("/usr/bin/python3", "-m http.server 80 --bind 127.0.0.1 --directory " & Served) With {.UseShellExecute = False})
+        Dim Form As MainForm = Ui.OpenMainForm(Ui.NewFolder())
+        Try
+            Threading.Thread.Sleep(1500)
+            File.WriteAllText(Path.Combine(Served, "dd.txt"), "1.0.1.0" & vbLf & "http://updates.example/setup.exe" & vbLf)
+            Dim Box = Check(Form, DialogResult.No)
+            Assert.Equal("Question", Box.Kind)
+            Assert.Equal(MessageBoxButtons.YesNo, Box.Buttons)
+
+            File.WriteAllText(Path.Combine(Served, "dd.txt"), GetType(MainForm).Assembly.GetName().Version.ToString() & vbLf & "http://updates.example/setup.exe" & vbLf)
+            Assert.Equal("Information", Check(Form, DialogResult.OK).Kind)
+        Finally
+            Server.Kill()
+            Form.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub NoServerIsReported()
+        Dim Form As MainForm = Ui.OpenMainForm(Ui.NewFolder())
+        Try
+            Assert.Equal("Warning", Check(Form, DialogResult.OK).Kind)
+        Finally
+            Form.Dispose()
+        End Try
+    End Sub
+End Class
