@@ -151,7 +151,7 @@ Partial Public Class MainForm
     ''' Writes the configuration into a folder of its own, from where FinishConfiguration sends it to the box
     ''' </summary>
     Private Sub output()
-        ConfigPath = IO.Path.Combine(IO.Path.GetTempPath(), "oscam-ftp") & IO.Path.DirectorySeparatorChar
+        ConfigPath = IO.Path.Combine(IO.Path.GetTempPath(), "oscam-ftp")
         If IO.Directory.Exists(ConfigPath) Then IO.Directory.Delete(ConfigPath, True)
         IO.Directory.CreateDirectory(ConfigPath)
         ToolStripProgressBar.Value = 0
