@@ -102,6 +102,96 @@ Partial Public Class MainForm
         End If
     End Sub
 
+    Private Sub OnLLine1CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBoxLLine1.CheckedChanged
+        If CheckBoxLLine1.Checked = True Then
+            TextBoxLLine1Server.Enabled = True
+            NumericUpDownLLine1Port.Enabled = True
+            TextBoxLline1User.Enabled = True
+            TextBoxLline1Password.Enabled = True
+            LabelLLine1Server.Enabled = True
+            LabelLLine1Port.Enabled = True
+            LabelLLine1User.Enabled = True
+            LabelLLine1Password.Enabled = True
+
+            If CheckBoxLLine2.Checked = False And _
+            CheckBoxCLine1.Checked = False And _
+            CheckBoxCLine2.Checked = False Then
+
+                If LoadActive = StringLookup.cs("lŮ") Then
+                    MsgBox(MgcamdModusMessage, vbInformation, HintTitle)
+                End If
+                RadioButtonModusMgcamdCCcam.Checked = True
+                RadioButtonModusMgcamdNewcamd.Enabled = False
+                RadioButtonModusMgcamdCCcam.Enabled = False
+                LabelMgcamdModus.Enabled = False
+            End If
+        Else
+            TextBoxLLine1Server.Enabled = False
+            NumericUpDownLLine1Port.Enabled = False
+            TextBoxLline1User.Enabled = False
+            TextBoxLline1Password.Enabled = False
+            LabelLLine1Server.Enabled = False
+            LabelLLine1Port.Enabled = False
+            LabelLLine1User.Enabled = False
+            LabelLLine1Password.Enabled = False
+
+            If CheckBoxLLine1.Checked = False And _
+            CheckBoxLLine2.Checked = False And _
+            CheckBoxCLine1.Checked = False And _
+            CheckBoxCLine2.Checked = False Then
+
+                RadioButtonModusMgcamdCCcam.Enabled = True
+                RadioButtonModusMgcamdNewcamd.Enabled = True
+                LabelMgcamdModus.Enabled = True
+            End If
+        End If
+    End Sub
+
+    Private Sub OnLLine2CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBoxLLine2.CheckedChanged
+        If CheckBoxLLine2.Checked = True Then
+            TextBoxLLine2Server.Enabled = True
+            NumericUpDownLLine2Port.Enabled = True
+            TextBoxLline2User.Enabled = True
+            TextBoxLline2Password.Enabled = True
+            LabelLLine2Server.Enabled = True
+            LabelLLine2Port.Enabled = True
+            LabelLLine2User.Enabled = True
+            LabelLLine2Password.Enabled = True
+
+            If CheckBoxLLine1.Checked = False And _
+            CheckBoxCLine1.Checked = False And _
+            CheckBoxCLine2.Checked = False Then
+
+                If LoadActive = StringLookup.cs("lŮ") Then
+                    MsgBox(MgcamdModusMessage, vbInformation, HintTitle)
+                End If
+                RadioButtonModusMgcamdCCcam.Checked = True
+                RadioButtonModusMgcamdNewcamd.Enabled = False
+                RadioButtonModusMgcamdCCcam.Enabled = False
+                LabelMgcamdModus.Enabled = False
+            End If
+        Else
+            TextBoxLLine2Server.Enabled = False
+            NumericUpDownLLine2Port.Enabled = False
+            TextBoxLline2User.Enabled = False
+            TextBoxLline2Password.Enabled = False
+            LabelLLine2Server.Enabled = False
+            LabelLLine2Port.Enabled = False
+            LabelLLine2User.Enabled = False
+            LabelLLine2Password.Enabled = False
+
+            If CheckBoxLLine1.Checked = False And _
+            CheckBoxLLine2.Checked = False And _
+            CheckBoxCLine1.Checked = False And _
+            CheckBoxCLine2.Checked = False Then
+
+                RadioButtonModusMgcamdCCcam.Enabled = True
+                RadioButtonModusMgcamdNewcamd.Enabled = True
+                LabelMgcamdModus.Enabled = True
+            End If
+        End If
+    End Sub
+
     Private Sub OnNLine1CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBoxNLine1.CheckedChanged
         If CheckBoxNLine1.Checked = True Then
             LabelNLine1Provider.Enabled = True

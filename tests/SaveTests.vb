@@ -51,4 +51,32 @@ Public Class SaveTests
             Form.Dispose()
         End Try
     End Sub
+
+    <Fact>
+    Public Sub CheckingAnLLineOpensItsFieldsAndLocksTheModeAndSaveWritesItsReader()
+        Dim Folder As String = Ui.NewFolder()
+        Dim Form As MainForm = Ui.OpenMainForm(Folder)
+        Try
+            Form.RadioButtonModusMgcamdNewcamd.Checked = True
+            Dim Boxes = Ui.Answering(Sub() Form.CheckBoxLLine1.Checked = True, DialogResult.OK)
+            Assert.Equal("Information", Boxes(0).Kind)
+            Assert.True(Form.TextBoxLLine1Server.Enabled)
+            Assert.True(Form.RadioButtonModusMgcamdCCcam.Checked)
+            Assert.False(Form.RadioButtonModusMgcamdNewcamd.Enabled)
+            Form.CheckBoxLLine1.Checked = False
+            Assert.False(Form.TextBoxLLine1Server.Enabled)
+            Assert.True(Form.RadioButtonModusMgcamdNewcamd.Enabled)
+
+            Ui.Answering(Sub() Form.CheckBoxLLine2.Checked = True, DialogResult.OK)
+            Assert.True(Form.TextBoxLLine2Server.Enabled)
+            Form.TextBoxLLine2Server.Text = "lline.example"
+            Form.NumericUpDownLLine2Port.Value = 12000
+            Assert.Throws(Of UnauthorizedAccessException)(Sub() Ui.Answering(AddressOf Form.ButtonSave.PerformClick, DialogResult.Yes))
+            Dim Readers As String = File.ReadAllText(Path.Combine(Folder, "oscam.server"))
+            Assert.Contains("label = lline2", Readers)
+            Assert.Contains("device = lline.example,12000", Readers)
+        Finally
+            Form.Dispose()
+        End Try
+    End Sub
 End Class
