@@ -4,75 +4,83 @@ Public Class FileMenuTests
 
     <Fact>
     Public Sub SaveWritesTheVersionLineAndTheSettingsOrSaysThereIsNothingToSave()
-        Dim Form As MainForm = Ui.OpenMainForm(Ui.NewFolder())
-        Try
-            Dim Boxes = Ui.Answering(AddressOf Form.KonfigurationSichernToolStripMenuItem.PerformClick, DialogResult.OK)
-            Assert.Equal("Warning", Boxes(0).Kind)
+        Ui.OnUi(Sub()
+            Dim Form As MainForm = Ui.OpenMainForm(Ui.NewFolder())
+            Try
+                Dim Boxes = Ui.Answering(AddressOf Form.KonfigurationSichernToolStripMenuItem.PerformClick, DialogResult.OK)
+                Assert.Equal("Warning", Boxes(0).Kind)
 
-            Dim Saved As String = Path.Combine(Ui.NewFolder(), "saved.occ")
-            Form.TextBoxWebifUser.Text = "webadmin"
-            Form.NumericUpDownWebifPort.Value = 8888
-            Boxes = Ui.Answering(AddressOf Form.KonfigurationSichernToolStripMenuItem.PerformClick,
-                                 New Ui.Pick(Form.SaveFileDialogConfig, Saved), DialogResult.OK)
-            Assert.Equal("Information", Boxes(0).Kind)
-            Dim Lines() As String = File.ReadAllText(Saved).Split(ControlChars.Cr)
-            Assert.Equal(ProgramVersion, Lines(0))
-            Assert.Contains("user=webadmin", Lines)
-            Assert.Contains("port=8888", Lines)
-            Assert.Contains("ftpuser=root", Lines)
-        Finally
-            Form.Dispose()
-        End Try
+                Dim Saved As String = Path.Combine(Ui.NewFolder(), "saved.occ")
+                Form.TextBoxWebifUser.Text = "webadmin"
+                Form.NumericUpDownWebifPort.Value = 8888
+                Boxes = Ui.Answering(AddressOf Form.KonfigurationSichernToolStripMenuItem.PerformClick,
+                                     New Ui.Pick(Form.SaveFileDialogConfig, Saved), DialogResult.OK)
+                Assert.Equal("Information", Boxes(0).Kind)
+                Dim Lines() As String = File.ReadAllText(Saved).Split(ControlChars.Cr)
+                Assert.Equal(ProgramVersion, Lines(0))
+                Assert.Contains("user=webadmin", Lines)
+                Assert.Contains("port=8888", Lines)
+                Assert.Contains("ftpuser=root", Lines)
+            Finally
+                Form.Dispose()
+            End Try
+        End Sub)
     End Sub
 
     <Fact>
     Public Sub LoadReportsABadHeaderAndStopsAtTheHiddenHeaderCheck()
-        Dim Form As MainForm = Ui.OpenMainForm(Ui.NewFolder())
-        Dim Load = Sub(Text As String, Answers() As Object)
-                       Dim Loaded As String = Path.Combine(Ui.NewFolder(), "loaded.occ")
-                       File.WriteAllText(Loaded, Text)
-                       Dim Boxes = Ui.Answering(AddressOf Form.KonfigurationLadenToolStripMenuItem.PerformClick,
-                                                New Object() {New Ui.Pick(Form.OpenFileDialogConfig, Loaded)}.Concat(Answers).ToArray())
-                       If Answers.Length > 0 Then Assert.Equal("Error", Boxes(0).Kind)
-                   End Sub
-        Try
-            Form.TextBoxFTPUser.Text = "other"
-            Load("version=1.0.0.0" & vbLf & "comment=#" & vbLf & "ftpuser=boxuser" & vbLf, {DialogResult.OK})
-            Assert.Equal("root", Form.TextBoxFTPUser.Text)
-            ' Line 1 must hold the value that the header check compares with, a hidden "" literal; an empty
-            ' value then fails at SplitString(1).Substring(0, 1), which And evaluates for every header line.
-            Assert.Throws(Of ArgumentOutOfRangeException)(Sub() Load("=" & vbLf & "=#" & vbLf & "=" & vbLf & "=" & vbLf, {}))
-        Finally
-            Form.Dispose()
-        End Try
+        Ui.OnUi(Sub()
+            Dim Form As MainForm = Ui.OpenMainForm(Ui.NewFolder())
+            Dim Load = Sub(Text As String, Answers() As Object)
+                           Dim Loaded As String = Path.Combine(Ui.NewFolder(), "loaded.occ")
+                           File.WriteAllText(Loaded, Text)
+                           Dim Boxes = Ui.Answering(AddressOf Form.KonfigurationLadenToolStripMenuItem.PerformClick,
+                                                    New Object() {New Ui.Pick(Form.OpenFileDialogConfig, Loaded)}.Concat(Answers).ToArray())
+                           If Answers.Length > 0 Then Assert.Equal("Error", Boxes(0).Kind)
+                       End Sub
+            Try
+                Form.TextBoxFTPUser.Text = "other"
+                Load("version=1.0.0.0" & vbLf & "comment=#" & vbLf & "ftpuser=boxuser" & vbLf, {DialogResult.OK})
+                Assert.Equal("root", Form.TextBoxFTPUser.Text)
+                ' Line 1 must hold the value that the header check compares with, a hidden "" literal; an empty
+                ' value then fails at SplitString(1).Substring(0, 1), which And evaluates for every header line.
+                Assert.Throws(Of ArgumentOutOfRangeException)(Sub() Load("=" & vbLf & "=#" & vbLf & "=" & vbLf & "=" & vbLf, {}))
+            Finally
+                Form.Dispose()
+            End Try
+        End Sub)
     End Sub
 
     <Fact>
     Public Sub NewAsksBeforeItResetsAChangedForm()
-        Dim Form As MainForm = Ui.OpenMainForm(Ui.NewFolder())
-        Try
-            Form.TextBoxWebifUser.Text = "webadmin"
-            Ui.Answering(AddressOf Form.NeueKonfigurationToolStripMenuItem.PerformClick, DialogResult.No)
-            Assert.Equal("webadmin", Form.TextBoxWebifUser.Text)
-            Dim Boxes = Ui.Answering(AddressOf Form.NeueKonfigurationToolStripMenuItem.PerformClick, DialogResult.Yes)
-            Assert.Equal(MessageBoxButtons.YesNo, Boxes(0).Buttons)
-            Assert.Equal("admin", Form.TextBoxWebifUser.Text)
-            Ui.Answering(AddressOf Form.NeueKonfigurationToolStripMenuItem.PerformClick)
-        Finally
-            Form.Dispose()
-        End Try
+        Ui.OnUi(Sub()
+            Dim Form As MainForm = Ui.OpenMainForm(Ui.NewFolder())
+            Try
+                Form.TextBoxWebifUser.Text = "webadmin"
+                Ui.Answering(AddressOf Form.NeueKonfigurationToolStripMenuItem.PerformClick, DialogResult.No)
+                Assert.Equal("webadmin", Form.TextBoxWebifUser.Text)
+                Dim Boxes = Ui.Answering(AddressOf Form.NeueKonfigurationToolStripMenuItem.PerformClick, DialogResult.Yes)
+                Assert.Equal(MessageBoxButtons.YesNo, Boxes(0).Buttons)
+                Assert.Equal("admin", Form.TextBoxWebifUser.Text)
+                Ui.Answering(AddressOf Form.NeueKonfigurationToolStripMenuItem.PerformClick)
+            Finally
+                Form.Dispose()
+            End Try
+        End Sub)
     End Sub
 
     <Fact>
     Public Sub ClosingAChangedFormAsksAndNoKeepsItOpen()
-        Dim Form As MainForm = Ui.OpenMainForm(Ui.NewFolder())
-        Try
-            Form.CheckBoxUser2Activate.Checked = True
-            Dim Boxes = Ui.Answering(AddressOf Form.Close, DialogResult.No)
-            Assert.Equal(MessageBoxButtons.YesNo, Boxes(0).Buttons)
-            Assert.True(Form.Visible)
-        Finally
-            Form.Dispose()
-        End Try
+        Ui.OnUi(Sub()
+            Dim Form As MainForm = Ui.OpenMainForm(Ui.NewFolder())
+            Try
+                Form.CheckBoxUser2Activate.Checked = True
+                Dim Boxes = Ui.Answering(AddressOf Form.Close, DialogResult.No)
+                Assert.Equal(MessageBoxButtons.YesNo, Boxes(0).Buttons)
+                Assert.True(Form.Visible)
+            Finally
+                Form.Dispose()
+            End Try
+        End Sub)
     End Sub
 End Class

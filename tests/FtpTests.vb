@@ -43,54 +43,60 @@ Public Class FtpTests
 
     <Fact>
     Public Sub FtpSaveWritesTheFilesIntoItsOwnFolderAndStopsBeforeTheTransfer()
-        Dim Form As MainForm = OpenFtpForm()
-        Try
-            ' The chain stops at the user file, whose name is a hidden string (ConfigPath & ""), so
-            ' FinishConfiguration, which sends the files, is not reached.
-            Assert.Throws(Of UnauthorizedAccessException)(Sub() Ui.Answering(AddressOf Form.ButtonSave.PerformClick))
-            Dim Own As String = Path.Combine(Path.GetTempPath(), "oscam-ftp")
-            Assert.Contains("label = nline1", File.ReadAllText(Path.Combine(Own, "oscam.server")))
-            Assert.True(File.Exists(Path.Combine(Own, "oscam.conf")))
-            Assert.Empty(Directory.GetFiles(Box.Folder))
-        Finally
-            Form.Dispose()
-        End Try
+        Ui.OnUi(Sub()
+            Dim Form As MainForm = OpenFtpForm()
+            Try
+                ' The chain stops at the user file, whose name is a hidden string (ConfigPath & ""), so
+                ' FinishConfiguration, which sends the files, is not reached.
+                Assert.Throws(Of UnauthorizedAccessException)(Sub() Ui.Answering(AddressOf Form.ButtonSave.PerformClick))
+                Dim Own As String = Path.Combine(Path.GetTempPath(), "oscam-ftp")
+                Assert.Contains("label = nline1", File.ReadAllText(Path.Combine(Own, "oscam.server")))
+                Assert.True(File.Exists(Path.Combine(Own, "oscam.conf")))
+                Assert.Empty(Directory.GetFiles(Box.Folder))
+            Finally
+                Form.Dispose()
+            End Try
+        End Sub)
     End Sub
 
     <Fact>
     Public Sub FinishingAnFtpSaveSendsEachFileToTheBoxAndReportsAFailedTransfer()
-        Dim Form As MainForm = OpenFtpForm()
-        Dim Finish = GetType(MainForm).GetMethod("FinishConfiguration", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-        Try
-            Dim Written As String = Ui.NewFolder() & Path.DirectorySeparatorChar
-            File.WriteAllText(Written & "oscam.conf", "[global]")
-            File.WriteAllText(Written & "oscam.server", "[reader]")
-            GetType(MainForm).GetField("speichern", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(Form, False)
-            Form.ConfigPath = Written
-            Dim Boxes = Ui.Answering(Sub() Finish.Invoke(Form, Nothing), DialogResult.OK)
-            Assert.Equal("Information", Boxes(0).Kind)
-            Assert.Equal("[global]", File.ReadAllText(Path.Combine(Box.Folder, "oscam.conf")))
-            Assert.Equal("[reader]", File.ReadAllText(Path.Combine(Box.Folder, "oscam.server")))
+        Ui.OnUi(Sub()
+            Dim Form As MainForm = OpenFtpForm()
+            Dim Finish = GetType(MainForm).GetMethod("FinishConfiguration", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+            Try
+                Dim Written As String = Ui.NewFolder() & Path.DirectorySeparatorChar
+                File.WriteAllText(Written & "oscam.conf", "[global]")
+                File.WriteAllText(Written & "oscam.server", "[reader]")
+                GetType(MainForm).GetField("speichern", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(Form, False)
+                Form.ConfigPath = Written
+                Dim Boxes = Ui.Answering(Sub() Finish.Invoke(Form, Nothing), DialogResult.OK)
+                Assert.Equal("Information", Boxes(0).Kind)
+                Assert.Equal("[global]", File.ReadAllText(Path.Combine(Box.Folder, "oscam.conf")))
+                Assert.Equal("[reader]", File.ReadAllText(Path.Combine(Box.Folder, "oscam.server")))
 
-            Form.TextBoxFTPPassword.Text = "wrong"
-            Boxes = Ui.Answering(Sub() Finish.Invoke(Form, Nothing), DialogResult.OK)
-            Assert.Equal("Error", Boxes(0).Kind)
-        Finally
-            Form.Dispose()
-        End Try
+                Form.TextBoxFTPPassword.Text = "wrong"
+                Boxes = Ui.Answering(Sub() Finish.Invoke(Form, Nothing), DialogResult.OK)
+                Assert.Equal("Error", Boxes(0).Kind)
+            Finally
+                Form.Dispose()
+            End Try
+        End Sub)
     End Sub
 
     <Fact>
     Public Sub FtpSaveToABoxThatDoesNotAnswerSaysSoAndSendsNothing()
-        Dim Form As MainForm = OpenFtpForm()
-        Try
-            File.WriteAllText("/proc/sys/net/ipv4/icmp_echo_ignore_all", "1")
-            Dim Boxes = Ui.Answering(AddressOf Form.ButtonSave.PerformClick, DialogResult.OK)
-            Assert.Equal("Error", Boxes(0).Kind)
-            Assert.Empty(Directory.GetFiles(Box.Folder))
-        Finally
-            File.WriteAllText("/proc/sys/net/ipv4/icmp_echo_ignore_all", "0")
-            Form.Dispose()
-        End Try
+        Ui.OnUi(Sub()
+            Dim Form As MainForm = OpenFtpForm()
+            Try
+                File.WriteAllText("/proc/sys/net/ipv4/icmp_echo_ignore_all", "1")
+                Dim Boxes = Ui.Answering(AddressOf Form.ButtonSave.PerformClick, DialogResult.OK)
+                Assert.Equal("Error", Boxes(0).Kind)
+                Assert.Empty(Directory.GetFiles(Box.Folder))
+            Finally
+                File.WriteAllText("/proc/sys/net/ipv4/icmp_echo_ignore_all", "0")
+                Form.Dispose()
+            End Try
+        End Sub)
     End Sub
 End Class

@@ -86,22 +86,34 @@ Friend Module Ui
         GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Target, {EventArgs.Empty})
     End Sub
 
-    Private Pump As Threading.Thread
+    Private Pump As WindowsFormsSynchronizationContext
 
     ''' <summary>
-    ''' Mono's WindowsFormsSynchronizationContext posts to one control, made on the first thread that uses it. The
-    ''' tests run on threads that end, so a thread that lives as long as the run makes that control and pumps it.
+    ''' Runs Body on the one thread that makes and drives the tests' windows, made once for the run, as the program
+    ''' has one. Mono's WindowsFormsSynchronizationContext posts to a control made on the first thread that uses it,
+    ''' and Mono's System.Drawing crashes when windows are made and painted on several threads at once.
     ''' </summary>
-    Private Sub StartPump()
-        If Pump IsNot Nothing Then Return
-        Dim Ready As New Threading.ManualResetEvent(False)
-        Pump = New Threading.Thread(Sub()
-                                        Dim Context As New WindowsFormsSynchronizationContext()
-                                        Ready.Set()
-                                        Application.Run()
-                                    End Sub) With {.IsBackground = True}
-        Pump.Start()
-        Ready.WaitOne()
+    Friend Sub OnUi(ByVal Body As Action)
+        If Pump Is Nothing Then
+            Dim Ready As New Threading.ManualResetEvent(False)
+            Dim Thread As New Threading.Thread(Sub()
+                                                   Pump = New WindowsFormsSynchronizationContext()
+                                                   Ready.Set()
+                                                   Application.Run()
+                                               End Sub) With {.IsBackground = True}
+            Thread.SetApartmentState(Threading.ApartmentState.STA)
+            Thread.Start()
+            Ready.WaitOne()
+        End If
+        Dim Failure As Exception = Nothing
+        Pump.Send(Sub()
+                      Try
+                          Body()
+                      Catch ex As Exception
+                          Failure = ex
+                      End Try
+                  End Sub, Nothing)
+        If Failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(Failure).Throw()
     End Sub
 
     ''' <summary>
@@ -109,7 +121,6 @@ Friend Module Ui
     ''' folder of the settings set to Folder.
     ''' </summary>
     Friend Function OpenMainForm(ByVal Folder As String) As MainForm
-        StartPump()
         Global.App.Configuration.My.MySettings.Default.Folder = Folder
         Dim Form As MainForm = Global.App.Configuration.My.MyProject.Forms.MainForm
         Form.Show()
@@ -118,12 +129,15 @@ Friend Module Ui
     End Function
 
     ''' <summary>
-    ''' Starts the program its own way (its entry point, on a thread of its own, so that it gets its own default
-    ''' instances) and hands its main window to OnMainWindow once it is on screen; then closes the window,
-    ''' which ends the program. Returns whether the splash form was seen first.
+    ''' Starts the program its own way (its entry point, on a thread of its own, as a new process has: its own
+    ''' message queue, My.Application and default instances) and hands its main window to OnMainWindow once it
+    ''' is on screen; then closes the window, which ends the program. Returns whether the splash form was seen
+    ''' first. The calling thread waits meanwhile, so that only the program's thread drives windows.
     ''' </summary>
     Friend Function StartProgram(ByVal OnMainWindow As Action(Of MainForm)) As Boolean
-        StartPump()
+        ' My.Settings joins its save to the Shutdown of the My.Application of the thread that first reads it;
+        ' this lets the program's thread join it.
+        GetType(Global.App.Configuration.My.MySettings).GetField("addedHandler", BindingFlags.NonPublic Or BindingFlags.Static).SetValue(Nothing, False)
         Dim SplashSeen As Boolean = False
         Dim Failure As Exception = Nothing
         Dim Program As New Threading.Thread(
@@ -151,6 +165,7 @@ Friend Module Ui
                     End Sub
                 Watch.Start()
                 GetType(MainForm).Assembly.EntryPoint.Invoke(Nothing, {New String() {}})
+                If Not Done Then Failure = New TimeoutException("the program ended before its main window showed")
             End Sub)
         Program.SetApartmentState(Threading.ApartmentState.STA)
         Program.Start()

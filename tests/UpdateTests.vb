@@ -10,31 +10,35 @@ Public Class UpdateTests
 
     <Fact>
     Public Sub ANewerVersionIsOfferedAndTheSameIsNot()
-        Dim Served As String = Ui.NewFolder()
-        Dim Server = Process.Start(New ProcessStartInfo("/usr/bin/python3", "-m http.server 80 --bind 127.0.0.1 --directory " & Served) With {.UseShellExecute = False})
-        Dim Form As MainForm = Ui.OpenMainForm(Ui.NewFolder())
-        Try
-            Threading.Thread.Sleep(1500)
-            File.WriteAllText(Path.Combine(Served, "dd.txt"), "1.0.1.0" & vbLf & "http://updates.example/setup.exe" & vbLf)
-            Dim Box = Check(Form, DialogResult.No)
-            Assert.Equal("Question", Box.Kind)
-            Assert.Equal(MessageBoxButtons.YesNo, Box.Buttons)
+        Ui.OnUi(Sub()
+            Dim Served As String = Ui.NewFolder()
+            Dim Server = Process.Start(New ProcessStartInfo("/usr/bin/python3", "-m http.server 80 --bind 127.0.0.1 --directory " & Served) With {.UseShellExecute = False})
+            Dim Form As MainForm = Ui.OpenMainForm(Ui.NewFolder())
+            Try
+                Threading.Thread.Sleep(1500)
+                File.WriteAllText(Path.Combine(Served, "dd.txt"), "1.0.1.0" & vbLf & "http://updates.example/setup.exe" & vbLf)
+                Dim Box = Check(Form, DialogResult.No)
+                Assert.Equal("Question", Box.Kind)
+                Assert.Equal(MessageBoxButtons.YesNo, Box.Buttons)
 
-            File.WriteAllText(Path.Combine(Served, "dd.txt"), GetType(MainForm).Assembly.GetName().Version.ToString() & vbLf & "http://updates.example/setup.exe" & vbLf)
-            Assert.Equal("Information", Check(Form, DialogResult.OK).Kind)
-        Finally
-            Server.Kill()
-            Form.Dispose()
-        End Try
+                File.WriteAllText(Path.Combine(Served, "dd.txt"), GetType(MainForm).Assembly.GetName().Version.ToString() & vbLf & "http://updates.example/setup.exe" & vbLf)
+                Assert.Equal("Information", Check(Form, DialogResult.OK).Kind)
+            Finally
+                Server.Kill()
+                Form.Dispose()
+            End Try
+        End Sub)
     End Sub
 
     <Fact>
     Public Sub NoServerIsReported()
-        Dim Form As MainForm = Ui.OpenMainForm(Ui.NewFolder())
-        Try
-            Assert.Equal("Warning", Check(Form, DialogResult.OK).Kind)
-        Finally
-            Form.Dispose()
-        End Try
+        Ui.OnUi(Sub()
+            Dim Form As MainForm = Ui.OpenMainForm(Ui.NewFolder())
+            Try
+                Assert.Equal("Warning", Check(Form, DialogResult.OK).Kind)
+            Finally
+                Form.Dispose()
+            End Try
+        End Sub)
     End Sub
 End Class
