@@ -4,6 +4,14 @@
 ''' </summary>
 Public Class UpdateTests
 
+    ''' <summary>
+    ''' Mono keeps an idle connection's service point for 100 s on a timer; one still pending when xunit unloads the
+    ''' test domain can hang the unload. Idle service points are let go at once instead.
+    ''' </summary>
+    Public Sub New()
+        Net.ServicePointManager.MaxServicePointIdleTime = 1
+    End Sub
+
     Private Function Check(ByVal Form As MainForm, ByVal Answer As DialogResult) As Ui.Shown
         Return Ui.Answering(Sub() Ui.Click(Form.PictureBoxUpdate), Answer)(0)
     End Function
