@@ -78,7 +78,7 @@ Partial Public Class MainForm
 
     Public Sub CheckForUpdate()
         PictureBoxUpdate.Cursor = Cursors.WaitCursor : Cursor = Cursors.WaitCursor
-        Try : My.Computer.Network.DownloadFile("http://updates.example/dd.txt",
+        Try : My.Computer.Network.DownloadFile("https://updates.example/dd.txt",
                                       Environment.GetFolderPath(
                                       Environment.SpecialFolder.ApplicationData) & "\udpt.txt",
                                       "",

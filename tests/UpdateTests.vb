@@ -1,8 +1,15 @@
 ''' <summary>
 ''' The update server is reached by its fixed host name, which the run's hosts entry points at 127.0.0.1;
-''' a plain HTTP server there serves the two-line file.
+''' an HTTPS server there, with the certificate for that name that tests/run.sh makes this machine trust,
+''' serves the two-line file.
 ''' </summary>
 Public Class UpdateTests
+
+    Private Const Server As String = "import functools, http.server, ssl, sys; " &
+        "c = ssl.SSLContext(ssl.PROTOCOL_TLS_SERVER); " &
+        "c.load_cert_chain('/usr/local/share/ca-certificates/updates.example.crt', '/etc/ssl/private/updates.example.key'); " &
+        "s = http.server.HTTPServer(('127.0.0.1', 443), functools.partial(http.server.SimpleHTTPRequestHandler, directory=sys.argv[1])); " &
+        "s.socket = c.wrap_socket(s.socket, server_side=True); s.serve_forever()"
 
     ''' <summary>
     ''' Mono keeps an idle connection's service point for 100 s on a timer; one still pending when xunit unloads the
@@ -20,7 +27,7 @@ Public Class UpdateTests
     Public Sub ANewerVersionIsOfferedAndTheSameIsNot()
         Ui.OnUi(Sub()
             Dim Served As String = Ui.NewFolder()
-            Dim Server = Process.Start(New ProcessStartInfo("/usr/bin/python3", "-m http.server 80 --bind 127.0.0.1 --directory " & Served) With {.UseShellExecute = False})
+            Dim Server = Process.Start(New ProcessStartInfo("/usr/bin/python3", "-c """ & UpdateTests.Server & """ " & Served) With {.UseShellExecute = False})
             Dim Form As MainForm = Ui.OpenMainForm(Ui.NewFolder())
             Try
                 Threading.Thread.Sleep(1500)
