@@ -8,13 +8,13 @@ Partial Public Class MainForm
         If PatternLocation >= 0 Then
             SplitString = SplitAtSeparator(SearchPattern)
             If FindNumber < 5 Then
-                If FindNumber = 1 And Not SplitString(1) = "" Or FindNumber = 2 And Not SplitString(1).Substring(0, 1) = "#" Or FindNumber = 3 And Not SplitString(1) = "" Or FindNumber = 4 And Not SplitString(1) = "" Then
+                If FindNumber = 1 AndAlso Not SplitString(1) = "" OrElse FindNumber = 2 AndAlso Not SplitString(1).StartsWith("#") OrElse FindNumber = 3 AndAlso Not SplitString(1) = "" OrElse FindNumber = 4 AndAlso Not SplitString(1) = "" Then
                     ApplySetting = False
                     Exit Function
                 End If
             ElseIf SplitString(0) = "cputype" Then
                 If SplitString(1) = "" Or SplitString(1) = "x86" Then
-                    CheckBoxFTP.Checked = SplitString(1)
+                    CheckBoxFTP.Checked = SplitString(1) <> "x86"
                     Return True
                 Else
                     Return False
@@ -34,13 +34,13 @@ Partial Public Class MainForm
                 Do
                     punkt = SplitString(1).IndexOf(".")
                     If punkt > 0 Then
-                        If IsNumeric(SplitString(1).Substring(0, punkt)) And SplitString(1).Substring(0, punkt) >= 0 And SplitString(1).Substring(0, punkt) <= 255 Then
+                        If IsNumeric(SplitString(1).Substring(0, punkt)) AndAlso SplitString(1).Substring(0, punkt) >= 0 AndAlso SplitString(1).Substring(0, punkt) <= 255 Then
                             PointPosition += 1
                         End If
                         SplitString(1) = SplitString(1).Substring(punkt + 1)
                     End If
                 Loop While punkt > 0
-                If PointPosition = 3 And IsNumeric(SplitString(1)) And SplitString(1) >= 0 And SplitString(1) <= 255 Then
+                If PointPosition = 3 AndAlso IsNumeric(SplitString(1)) AndAlso SplitString(1) >= 0 AndAlso SplitString(1) <= 255 Then
                     TextBoxFTPIP.Text = FtpAddress
                     Return True
                 Else
@@ -124,13 +124,13 @@ Partial Public Class MainForm
                 Do
                     punkt = SplitString(1).IndexOf(".")
                     If punkt > 0 Then
-                        If IsNumeric(SplitString(1).Substring(0, punkt)) And SplitString(1).Substring(0, punkt) >= 0 And SplitString(1).Substring(0, punkt) <= 255 Then
+                        If IsNumeric(SplitString(1).Substring(0, punkt)) AndAlso SplitString(1).Substring(0, punkt) >= 0 AndAlso SplitString(1).Substring(0, punkt) <= 255 Then
                             PunktPlace += 1
                         End If
                         SplitString(1) = SplitString(1).Substring(punkt + 1)
                     End If
                 Loop While punkt > 0
-                If PunktPlace = 3 And IsNumeric(SplitString(1)) And SplitString(1) >= 0 And SplitString(1) <= 255 Then
+                If PunktPlace = 3 AndAlso IsNumeric(SplitString(1)) AndAlso SplitString(1) >= 0 AndAlso SplitString(1) <= 255 Then
                     TextBoxWebifIPStart.Text = vierPunkte
                     Return True
                 Else
@@ -143,13 +143,13 @@ Partial Public Class MainForm
                 Do
                     punkt = SplitString(1).IndexOf(".")
                     If punkt > 0 Then
-                        If IsNumeric(SplitString(1).Substring(0, punkt)) And SplitString(1).Substring(0, punkt) >= 0 And SplitString(1).Substring(0, punkt) <= 255 Then
+                        If IsNumeric(SplitString(1).Substring(0, punkt)) AndAlso SplitString(1).Substring(0, punkt) >= 0 AndAlso SplitString(1).Substring(0, punkt) <= 255 Then
                             PunktPlace += 1
                         End If
                         SplitString(1) = SplitString(1).Substring(punkt + 1)
                     End If
                 Loop While punkt > 0
-                If PunktPlace = 3 And IsNumeric(SplitString(1)) And SplitString(1) >= 0 And SplitString(1) <= 255 Then
+                If PunktPlace = 3 AndAlso IsNumeric(SplitString(1)) AndAlso SplitString(1) >= 0 AndAlso SplitString(1) <= 255 Then
                     TextBoxWebifIPStop.Text = vierPunkte2
                     Return True
                 Else

@@ -28,23 +28,24 @@ Public Class FileMenuTests
     End Sub
 
     <Fact>
-    Public Sub LoadReportsABadHeaderAndStopsAtTheHiddenHeaderCheck()
+    Public Sub LoadReportsABadHeaderAndListsTheLinesItRefuses()
         Ui.OnUi(Sub()
             Dim Form As MainForm = Ui.OpenMainForm(Ui.NewFolder())
-            Dim Load = Sub(Text As String, Answers() As Object)
+            Dim Load = Function(Text As String) As String
                            Dim Loaded As String = Path.Combine(Ui.NewFolder(), "loaded.occ")
                            File.WriteAllText(Loaded, Text)
-                           Dim Boxes = Ui.Answering(AddressOf Form.KonfigurationLadenToolStripMenuItem.PerformClick,
-                                                    New Object() {New Ui.Pick(Form.OpenFileDialogConfig, Loaded)}.Concat(Answers).ToArray())
-                           If Answers.Length > 0 Then Assert.Equal("Error", Boxes(0).Kind)
-                       End Sub
+                           Return Ui.Answering(AddressOf Form.KonfigurationLadenToolStripMenuItem.PerformClick,
+                                               New Ui.Pick(Form.OpenFileDialogConfig, Loaded), DialogResult.OK)(0).Kind
+                       End Function
             Try
                 Form.TextBoxFTPUser.Text = "other"
-                Load("version=1.0.0.0" & vbLf & "comment=#" & vbLf & "ftpuser=boxuser" & vbLf, {DialogResult.OK})
+                Assert.Equal("Error", Load("version=1.0.0.0" & vbLf & "comment=#" & vbLf & "ftpuser=boxuser" & vbLf))
                 Assert.Equal("root", Form.TextBoxFTPUser.Text)
-                ' Line 1 must hold the value that the header check compares with, a hidden "" literal; an empty
-                ' value then fails at SplitString(1).Substring(0, 1), which And evaluates for every header line.
-                Assert.Throws(Of ArgumentOutOfRangeException)(Sub() Load("=" & vbLf & "=#" & vbLf & "=" & vbLf & "=" & vbLf, {}))
+                ' Empty header values, as the header check's hidden "" literals compare them; a box address given
+                ' as a name is a refused line of its own.
+                Assert.Equal("Warning", Load("=" & vbLf & "=#" & vbLf & "=" & vbLf & "=" & vbLf & "cputype=x86" & vbLf &
+                                             "1=box.example" & vbLf & "ftpuser=boxuser" & vbLf))
+                Assert.Equal("boxuser", Form.TextBoxFTPUser.Text)
             Finally
                 Form.Dispose()
             End Try
