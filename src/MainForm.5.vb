@@ -334,6 +334,7 @@ Partial Public Class MainForm
         CCcamSetting.WriteLine("" & Chr(11))
         'choose logfile
         If CheckBoxLoadbalancer.Checked = True Then
+            CCcamSetting.WriteLine("lb_mode = 1" & Chr(11))
             CCcamSetting.WriteLine("disablelog = 0" & Chr(11))
             CCcamSetting.WriteLine("" & Chr(11))
         End If
@@ -353,7 +354,7 @@ Partial Public Class MainForm
             CCcamSetting.WriteLine("httpuser = " & TextBoxWebifUser.Text & Chr(11))
             CCcamSetting.WriteLine("httppwd = " & TextBoxWebifPassword.Text & Chr(11))
             CCcamSetting.WriteLine("httprefresh = " & NumericUpDownWebifRefresh.Text & Chr(11))
-            CCcamSetting.WriteLine("httpallowed = " & TextBoxWebifIPStart.Text & "," & TextBoxWebifIPStop.Text & Chr(11))
+            CCcamSetting.WriteLine("httpallowed = " & TextBoxWebifIPStart.Text & "-" & TextBoxWebifIPStop.Text & Chr(11))
             CCcamSetting.WriteLine("httpdyndns = " & TextBoxWebifDynIP.Text & Chr(11))
             CCcamSetting.WriteLine("" & Chr(11))
         End If

@@ -9,6 +9,8 @@ Public Class SaveTests
                 Form.NumericUpDownCPU.Value = 2
                 Form.TextBoxLogfile.Text = "/tmp/oscam.log"
                 Form.TextBoxWebifUser.Text = "webadmin"
+                Form.TextBoxWebifIPStart.Text = "192.168.0.1"
+                Form.TextBoxWebifIPStop.Text = "192.168.0.254"
                 Form.ComboBoxCardreader0Device.SelectedIndex = 3
                 Form.CheckBoxNLine1.Checked = True
                 Form.TextBoxNLine1Server.Text = "nline.example"
@@ -24,7 +26,9 @@ Public Class SaveTests
                 Assert.Contains("[global]", Conf)
                 Assert.Contains("cardcache = 2", Conf)
                 Assert.Contains("logfile = /tmp/oscam.log", Conf)
+                Assert.Contains("lb_mode = 1", Conf)
                 Assert.Contains("httpuser = webadmin", Conf)
+                Assert.Contains("httpallowed = 192.168.0.1-192.168.0.254", Conf)
                 Dim Readers As String = File.ReadAllText(Path.Combine(Folder, "oscam.server"))
                 Assert.Equal(2, Readers.Split({"[reader]"}, StringSplitOptions.None).Length - 1)
                 Assert.Contains("label = reader0", Readers)
