@@ -246,6 +246,7 @@ Partial Public Class MainForm
 #Region "Pings"
     Public Function PingHost(ByVal TP_Host5 As String)
         mTry += 1
+        If mPing IsNot Nothing Then mPing.Dispose()
         mPing = New Ping
         mUserToken = Guid.NewGuid.ToByteArray
         mTimeOut = 1500

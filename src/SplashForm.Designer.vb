@@ -34,7 +34,7 @@ Partial Class SplashForm
         '
         'TimerStartOSCAM
         '
-        Me.TimerStartOSCAM.Enabled = True
+        Me.TimerStartOSCAM.Enabled = False
         Me.TimerStartOSCAM.Interval = 5000
         '
         'SplashForm
