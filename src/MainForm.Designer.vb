@@ -2,10 +2,10 @@ Partial Class MainForm
     Inherits System.Windows.Forms.Form
 
     'Hinweis: Die folgende Prozedur ist für den Windows Form-Designer erforderlich.
-        'Das Bearbeiten ist mit dem Windows Form-Designer möglich.  
-        'Das Bearbeiten mit dem Code-Editor ist nicht möglich.
+    'Das Bearbeiten ist mit dem Windows Form-Designer möglich.  
+    'Das Bearbeiten mit dem Code-Editor ist nicht möglich.
     <System.Diagnostics.DebuggerStepThrough()> _
-   private sub BuildLayout()
+    Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(MainForm))
         Me.TabControlMainConfig = New System.Windows.Forms.TabControl()
@@ -1852,5 +1852,5 @@ Partial Class MainForm
         Me.ResumeLayout(false)
         Me.PerformLayout
 
-End Sub
+    End Sub
 End Class

@@ -40,7 +40,7 @@ Partial Public Class MainForm
     Private _retryCount As Integer = 0
 
     Public Sub New()
-        BuildLayout()
+        InitializeComponent()
     End Sub
 
     <System.Diagnostics.DebuggerNonUserCode()>
