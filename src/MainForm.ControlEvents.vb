@@ -336,36 +336,36 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Function ValidateProgramLanguage(ByVal language As String) As Object
+    Private Function SetLanguageTexts(ByVal language As String) As Object
 
         Select Case language
             Case ""
-                LoadLocalizedTexts()
+                SetGermanTexts()
             Case ""
-                ApplyTranslations()
+                SetEnglishTexts()
         End Select
 
         Return True
     End Function
 
-    Private Sub SaveSettings(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBoxGerman.Click
+    Private Sub PictureBoxGerman_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBoxGerman.Click
         Select Case Programlanguage
             Case ""
                 MsgBox("", vbInformation, "")
             Case Else
-                If LoadLocalizedTexts() = True Then
+                If SetGermanTexts() = True Then
                     Programlanguage = ""
                     PopulateSelectors(ComboBoxCardreader0Device.SelectedIndex, ComboBoxCardreader1Device.SelectedIndex, ComboBoxCardreaderUSBDevice.SelectedIndex, ComboBoxNLine1Provider.SelectedIndex, ComboBoxNLine2Provider.SelectedIndex)
                 End If
         End Select
     End Sub
 
-    Private Sub ConfirmAndSaveSettings(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBoxEnglish.Click
+    Private Sub PictureBoxEnglish_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBoxEnglish.Click
         Select Case Programlanguage
             Case ""
                 MsgBox("", vbInformation, StringLookup.cs("LŪɬ͵"))
             Case Else
-                If ApplyTranslations() = True Then
+                If SetEnglishTexts() = True Then
                     Programlanguage = ""
                     PopulateSelectors(ComboBoxCardreader0Device.SelectedIndex, ComboBoxCardreader1Device.SelectedIndex, ComboBoxCardreaderUSBDevice.SelectedIndex, ComboBoxNLine1Provider.SelectedIndex, ComboBoxNLine2Provider.SelectedIndex)
                 End If

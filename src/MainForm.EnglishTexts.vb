@@ -1,7 +1,7 @@
 Partial Public Class MainForm
     Inherits Form
 
-  Private Function ApplyTranslations() As Object
+  Private Function SetEnglishTexts() As Object
 
     CardreaderUse = ""
 

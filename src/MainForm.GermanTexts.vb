@@ -1,7 +1,7 @@
 Partial Public Class MainForm
     Inherits Form
 
-    Private Function LoadLocalizedTexts() As Object
+    Private Function SetGermanTexts() As Object
         'Variables
         CardreaderUse = ""
         ProviderChoose = ""

@@ -8,7 +8,7 @@ Partial Public Class MainForm
         Dim mChanges As String = MsgBoxChanged()
 
         Select Case mChanges
-            Case Is = LanguageId
+            Case Is = LanguageDE
                 SaveAndClose()
             Case Else
                 Select Case MsgBox(CloseChanges, MsgBoxStyle.YesNo, HintTitle)
@@ -38,14 +38,14 @@ Partial Public Class MainForm
 
         Select Case Programlanguage
 
-            Case Is = LanguageId
-                LoadLocalizedTexts()
+            Case Is = LanguageDE
+                SetGermanTexts()
 
             Case Is = LanguageEN
-                ApplyTranslations()
+                SetEnglishTexts()
 
             Case Else
-                LoadLocalizedTexts()
+                SetGermanTexts()
 
         End Select
         Tooltipps = My.Settings.Tooltipps

@@ -135,7 +135,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub PictureBoxChangelog_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChangelogToolStripMenuItem.Click
-        ValidateProgramLanguage(Programlanguage)
+        SetLanguageTexts(Programlanguage)
         ChangelogForm.Size = New Drawing.Size(496, 284)
         ChangelogForm.Location = New System.Drawing.Point(Me.Location.X + 87, Me.Location.Y + 39)
         Me.Opacity = 0.75
@@ -143,7 +143,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub PictureBoxTestOpen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SpeicherorteToolStripMenuItem.Click
-        ValidateProgramLanguage(Programlanguage)
+        SetLanguageTexts(Programlanguage)
         If Directory.Exists(ConfigPath) = False Then
             ConfigPath = Application.StartupPath
             FolderSelectForm.TextBoxFolder.Text = ConfigPath

@@ -4,7 +4,7 @@ Partial Public Class MainForm
     ''' <summary>
     ''' Language ids kept in My.Settings.Language
     ''' </summary>
-    Private Const LanguageId As String = "de"
+    Private Const LanguageDE As String = "de"
     Private Const LanguageEN As String = "en"
 
     ''' <summary>
@@ -219,10 +219,10 @@ Partial Public Class MainForm
     End Function
 
     ''' <summary>
-    ''' LanguageId when closing needs no question, any other value when the form holds changes
+    ''' LanguageDE when closing needs no question, any other value when the form holds changes
     ''' </summary>
     Private Function MsgBoxChanged() As String
-        If GetConfigText() = "" Then Return LanguageId
+        If GetConfigText() = "" Then Return LanguageDE
         Return ""
     End Function
 End Class
