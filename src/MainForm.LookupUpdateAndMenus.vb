@@ -134,7 +134,7 @@ Partial Public Class MainForm
         System.Diagnostics.Process.Start("https://www.paypal.com/de/cgi-bin/webscr?cmd=_s-xclick&hosted_button_id=DONATE_BUTTON_ID")
     End Sub
 
-    Private Sub PictureBoxChangelog_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChangelogToolStripMenuItem.Click
+    Private Sub ChangelogToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChangelogToolStripMenuItem.Click
         SetLanguageTexts(Programlanguage)
         ChangelogForm.Size = New Drawing.Size(496, 284)
         ChangelogForm.Location = New System.Drawing.Point(Me.Location.X + 87, Me.Location.Y + 39)
@@ -142,7 +142,7 @@ Partial Public Class MainForm
         ChangelogForm.Show()
     End Sub
 
-    Private Sub PictureBoxTestOpen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SpeicherorteToolStripMenuItem.Click
+    Private Sub SpeicherorteToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SpeicherorteToolStripMenuItem.Click
         SetLanguageTexts(Programlanguage)
         If Directory.Exists(ConfigPath) = False Then
             ConfigPath = Application.StartupPath
@@ -155,7 +155,7 @@ Partial Public Class MainForm
         FolderSelectForm.Show()
     End Sub
 
-    Private Sub PictureBoxNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NeueKonfigurationToolStripMenuItem.Click
+    Private Sub NeueKonfigurationToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NeueKonfigurationToolStripMenuItem.Click
         Dim ConfigText As String = CStr(GetConfigText())
         Select Case ConfigText = ""
             Case Is = True
@@ -168,7 +168,7 @@ Partial Public Class MainForm
         End Select
     End Sub
 
-    Private Sub PictureBoxOpen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KonfigurationLadenToolStripMenuItem.Click
+    Private Sub KonfigurationLadenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KonfigurationLadenToolStripMenuItem.Click
         Dim linenumber As Integer = 1 : LoadError = "" : LoadActive = "1"
         Select Case OpenFileDialogConfig.ShowDialog()
             Case Is = DialogResult.OK
@@ -201,7 +201,7 @@ Partial Public Class MainForm
         LoadActive = "0"
     End Sub
 
-    Private Sub PictureBoxSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KonfigurationSichernToolStripMenuItem.Click
+    Private Sub KonfigurationSichernToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KonfigurationSichernToolStripMenuItem.Click
         Dim ConfigText As String = CStr(GetConfigText())
         Select Case ConfigText = ""
             Case Is = True
