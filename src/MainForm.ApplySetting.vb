@@ -2,13 +2,13 @@ Option Explicit On
 Partial Public Class MainForm
     Inherits Form
 
-    Private Function ApplySetting(ByVal SearchPattern As String, ByVal FindNumber As Integer) As Object
+    Private Function ApplySetting(ByVal Line As String, ByVal LineNumber As Integer) As Object
         Dim SplitString(2) As String
-        Dim PatternLocation = SearchPattern.IndexOf("=")
-        If PatternLocation >= 0 Then
-            SplitString = SplitAtSeparator(SearchPattern)
-            If FindNumber < 5 Then
-                If FindNumber = 1 AndAlso Not SplitString(1) = "" OrElse FindNumber = 2 AndAlso Not SplitString(1).StartsWith("#") OrElse FindNumber = 3 AndAlso Not SplitString(1) = "" OrElse FindNumber = 4 AndAlso Not SplitString(1) = "" Then
+        Dim SeparatorPosition = Line.IndexOf("=")
+        If SeparatorPosition >= 0 Then
+            SplitString = SplitAtSeparator(Line)
+            If LineNumber < 5 Then
+                If LineNumber = 1 AndAlso Not SplitString(1) = "" OrElse LineNumber = 2 AndAlso Not SplitString(1).StartsWith("#") OrElse LineNumber = 3 AndAlso Not SplitString(1) = "" OrElse LineNumber = 4 AndAlso Not SplitString(1) = "" Then
                     ApplySetting = False
                     Exit Function
                 End If
@@ -28,19 +28,19 @@ Partial Public Class MainForm
                     Return False
                 End If
             ElseIf SplitString(0) = "1" Then
-                Dim punkt As Integer = 0
-                Dim PointPosition As Integer = 0
+                Dim DotPosition As Integer = 0
+                Dim ValidParts As Integer = 0
                 Dim FtpAddress As String = SplitString(1)
                 Do
-                    punkt = SplitString(1).IndexOf(".")
-                    If punkt > 0 Then
-                        If IsNumeric(SplitString(1).Substring(0, punkt)) AndAlso SplitString(1).Substring(0, punkt) >= 0 AndAlso SplitString(1).Substring(0, punkt) <= 255 Then
-                            PointPosition += 1
+                    DotPosition = SplitString(1).IndexOf(".")
+                    If DotPosition > 0 Then
+                        If IsNumeric(SplitString(1).Substring(0, DotPosition)) AndAlso SplitString(1).Substring(0, DotPosition) >= 0 AndAlso SplitString(1).Substring(0, DotPosition) <= 255 Then
+                            ValidParts += 1
                         End If
-                        SplitString(1) = SplitString(1).Substring(punkt + 1)
+                        SplitString(1) = SplitString(1).Substring(DotPosition + 1)
                     End If
-                Loop While punkt > 0
-                If PointPosition = 3 AndAlso IsNumeric(SplitString(1)) AndAlso SplitString(1) >= 0 AndAlso SplitString(1) <= 255 Then
+                Loop While DotPosition > 0
+                If ValidParts = 3 AndAlso IsNumeric(SplitString(1)) AndAlso SplitString(1) >= 0 AndAlso SplitString(1) <= 255 Then
                     TextBoxFTPIP.Text = FtpAddress
                     Return True
                 Else
@@ -118,39 +118,39 @@ Partial Public Class MainForm
                     Return False
                 End If
             ElseIf SplitString(0) = "1" Then
-                Dim punkt As Integer = 0
-                Dim PunktPlace As Integer = 0
-                Dim vierPunkte As String = SplitString(1)
+                Dim DotPosition As Integer = 0
+                Dim ValidParts As Integer = 0
+                Dim StartAddress As String = SplitString(1)
                 Do
-                    punkt = SplitString(1).IndexOf(".")
-                    If punkt > 0 Then
-                        If IsNumeric(SplitString(1).Substring(0, punkt)) AndAlso SplitString(1).Substring(0, punkt) >= 0 AndAlso SplitString(1).Substring(0, punkt) <= 255 Then
-                            PunktPlace += 1
+                    DotPosition = SplitString(1).IndexOf(".")
+                    If DotPosition > 0 Then
+                        If IsNumeric(SplitString(1).Substring(0, DotPosition)) AndAlso SplitString(1).Substring(0, DotPosition) >= 0 AndAlso SplitString(1).Substring(0, DotPosition) <= 255 Then
+                            ValidParts += 1
                         End If
-                        SplitString(1) = SplitString(1).Substring(punkt + 1)
+                        SplitString(1) = SplitString(1).Substring(DotPosition + 1)
                     End If
-                Loop While punkt > 0
-                If PunktPlace = 3 AndAlso IsNumeric(SplitString(1)) AndAlso SplitString(1) >= 0 AndAlso SplitString(1) <= 255 Then
-                    TextBoxWebifIPStart.Text = vierPunkte
+                Loop While DotPosition > 0
+                If ValidParts = 3 AndAlso IsNumeric(SplitString(1)) AndAlso SplitString(1) >= 0 AndAlso SplitString(1) <= 255 Then
+                    TextBoxWebifIPStart.Text = StartAddress
                     Return True
                 Else
                     Return False
                 End If
             ElseIf SplitString(0) = "1" Then
-                Dim punkt As Integer = 0
-                Dim PunktPlace As Integer = 0
-                Dim vierPunkte2 As String = SplitString(1)
+                Dim DotPosition As Integer = 0
+                Dim ValidParts As Integer = 0
+                Dim StopAddress As String = SplitString(1)
                 Do
-                    punkt = SplitString(1).IndexOf(".")
-                    If punkt > 0 Then
-                        If IsNumeric(SplitString(1).Substring(0, punkt)) AndAlso SplitString(1).Substring(0, punkt) >= 0 AndAlso SplitString(1).Substring(0, punkt) <= 255 Then
-                            PunktPlace += 1
+                    DotPosition = SplitString(1).IndexOf(".")
+                    If DotPosition > 0 Then
+                        If IsNumeric(SplitString(1).Substring(0, DotPosition)) AndAlso SplitString(1).Substring(0, DotPosition) >= 0 AndAlso SplitString(1).Substring(0, DotPosition) <= 255 Then
+                            ValidParts += 1
                         End If
-                        SplitString(1) = SplitString(1).Substring(punkt + 1)
+                        SplitString(1) = SplitString(1).Substring(DotPosition + 1)
                     End If
-                Loop While punkt > 0
-                If PunktPlace = 3 AndAlso IsNumeric(SplitString(1)) AndAlso SplitString(1) >= 0 AndAlso SplitString(1) <= 255 Then
-                    TextBoxWebifIPStop.Text = vierPunkte2
+                Loop While DotPosition > 0
+                If ValidParts = 3 AndAlso IsNumeric(SplitString(1)) AndAlso SplitString(1) >= 0 AndAlso SplitString(1) <= 255 Then
+                    TextBoxWebifIPStop.Text = StopAddress
                     Return True
                 Else
                     Return False

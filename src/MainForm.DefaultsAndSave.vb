@@ -293,8 +293,8 @@ Partial Public Class MainForm
             group(i) = False
         Next
 
-        Dim response0 = (CheckBoxUser1Activate.Checked = False) And (Me.CheckBoxUser2Activate.Checked = False) And (CheckBoxDVBApiActivate.Checked = False)
-        If response0 = True Then
+        Dim noUser = (CheckBoxUser1Activate.Checked = False) And (Me.CheckBoxUser2Activate.Checked = False) And (CheckBoxDVBApiActivate.Checked = False)
+        If noUser = True Then
             response = MsgBox(ConfigWarnMessage, MsgBoxStyle.Question + MsgBoxStyle.YesNo, HintTitle)
         End If
 
@@ -311,7 +311,7 @@ Partial Public Class MainForm
                 Exit Sub
             Else
                 speichern = False
-                output()
+                WriteForFtp()
             End If
         Else
             speichern = True
@@ -323,44 +323,44 @@ Partial Public Class MainForm
     Private Sub WriteConfigFile()
         'creating file
         If Not ConfigPath.EndsWith(IO.Path.DirectorySeparatorChar) Then ConfigPath &= IO.Path.DirectorySeparatorChar
-        CCcamSetting = New IO.StreamWriter(ConfigPath & "oscam.conf")
+        ConfSetting = New IO.StreamWriter(ConfigPath & "oscam.conf")
 
         'writing to file
-        CCcamSetting.WriteLine("# Config file generated with oscam Config Creator" & Chr(11))
+        ConfSetting.WriteLine("# Config file generated with oscam Config Creator" & Chr(11))
         '[global]
-        CCcamSetting.WriteLine("[global]" & Chr(11))
-        CCcamSetting.WriteLine("cardcache = " & NumericUpDownCPU.Text & Chr(11))
-        CCcamSetting.WriteLine("" & Chr(11))
-        CCcamSetting.WriteLine("" & Chr(11))
+        ConfSetting.WriteLine("[global]" & Chr(11))
+        ConfSetting.WriteLine("cardcache = " & NumericUpDownCPU.Text & Chr(11))
+        ConfSetting.WriteLine("" & Chr(11))
+        ConfSetting.WriteLine("" & Chr(11))
         'choose logfile
         If CheckBoxLoadbalancer.Checked = True Then
-            CCcamSetting.WriteLine("lb_mode = 1" & Chr(11))
-            CCcamSetting.WriteLine("disablelog = 0" & Chr(11))
-            CCcamSetting.WriteLine("" & Chr(11))
+            ConfSetting.WriteLine("lb_mode = 1" & Chr(11))
+            ConfSetting.WriteLine("disablelog = 0" & Chr(11))
+            ConfSetting.WriteLine("" & Chr(11))
         End If
         If CheckBoxLogfile.Checked = True Then
-            CCcamSetting.WriteLine("logfile = " & TextBoxLogfile.Text & Chr(11))
-            CCcamSetting.WriteLine("maxlogsize = " & NumericUpDownLogfileSize.Value.ToString & Chr(11))
+            ConfSetting.WriteLine("logfile = " & TextBoxLogfile.Text & Chr(11))
+            ConfSetting.WriteLine("maxlogsize = " & NumericUpDownLogfileSize.Value.ToString & Chr(11))
         End If
 
         If CheckBoxInithistory.Checked = True Then
-            CCcamSetting.WriteLine("saveinithistory = 1" & Chr(11))
+            ConfSetting.WriteLine("saveinithistory = 1" & Chr(11))
         End If
 
         'writing [webif]
         If CheckBoxWebifActivate.Checked = True Then
-            CCcamSetting.WriteLine("[webif]" & Chr(11))
-            CCcamSetting.WriteLine("httpport = " & NumericUpDownWebifPort.Text & Chr(11))
-            CCcamSetting.WriteLine("httpuser = " & TextBoxWebifUser.Text & Chr(11))
-            CCcamSetting.WriteLine("httppwd = " & TextBoxWebifPassword.Text & Chr(11))
-            CCcamSetting.WriteLine("httprefresh = " & NumericUpDownWebifRefresh.Text & Chr(11))
-            CCcamSetting.WriteLine("httpallowed = " & TextBoxWebifIPStart.Text & "-" & TextBoxWebifIPStop.Text & Chr(11))
-            CCcamSetting.WriteLine("httpdyndns = " & TextBoxWebifDynIP.Text & Chr(11))
-            CCcamSetting.WriteLine("" & Chr(11))
+            ConfSetting.WriteLine("[webif]" & Chr(11))
+            ConfSetting.WriteLine("httpport = " & NumericUpDownWebifPort.Text & Chr(11))
+            ConfSetting.WriteLine("httpuser = " & TextBoxWebifUser.Text & Chr(11))
+            ConfSetting.WriteLine("httppwd = " & TextBoxWebifPassword.Text & Chr(11))
+            ConfSetting.WriteLine("httprefresh = " & NumericUpDownWebifRefresh.Text & Chr(11))
+            ConfSetting.WriteLine("httpallowed = " & TextBoxWebifIPStart.Text & "-" & TextBoxWebifIPStop.Text & Chr(11))
+            ConfSetting.WriteLine("httpdyndns = " & TextBoxWebifDynIP.Text & Chr(11))
+            ConfSetting.WriteLine("" & Chr(11))
         End If
 
         '[cardreader]
-        call_config_reader()
+        WriteReaderFile()
     End Sub
 
 End Class

@@ -70,7 +70,7 @@ Partial Public Class MainForm
         Me.LabelVersion.Text = LabelVersion.Text & ProgramVersion
         ConfigPath = My.Settings.Folder
 
-        If ConfigPath = "" Or ConfigPath = GetConfigFolder(WinX, WinX86) Then
+        If ConfigPath = "" Or ConfigPath = GetProgramFolder(ProgramFilesFolder, ProgramFilesX86Folder) Then
             ConfigPath = Application.StartupPath
         End If
 

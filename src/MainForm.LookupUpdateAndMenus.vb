@@ -13,17 +13,17 @@ Partial Public Class MainForm
             Case Is = True
                 ToolStripProgressBar.Value = 110
                 TimerIP.Stop() : TimerIP.Enabled = False : mTry = 0
-                Dim charloc1 As Integer = mIP.IndexOf(CStr(";"))
+                Dim SemicolonPosition As Integer = mIP.IndexOf(CStr(";"))
                 Dim charloc2 As Integer = 0
-                Select Case charloc1 > charloc2
+                Select Case SemicolonPosition > charloc2
                     Case Is = True
                         MsgBox(CoolstreamIP6Found, 16, HintTitle)
                         ResetCursorAndProgress()
                     Case Else
                         TextBoxFTPIP.Text = mIP
-                        Dim mipfull() As String = mIP.Split(CStr("."))
-                        TextBoxWebifIPStart.Text = mipfull(0) & "/" & mipfull(1) & "/" & mipfull(2) & "-" & "255"
-                        TextBoxWebifIPStop.Text = mipfull(0) & "/" & mipfull(1) & "/" & mipfull(2) & "/"
+                        Dim IPParts() As String = mIP.Split(CStr("."))
+                        TextBoxWebifIPStart.Text = IPParts(0) & "/" & IPParts(1) & "/" & IPParts(2) & "-" & "255"
+                        TextBoxWebifIPStop.Text = IPParts(0) & "/" & IPParts(1) & "/" & IPParts(2) & "/"
                         MsgBox(CoolstreamIP4Found, 64, HintTitle)
                         ResetCursorAndProgress()
                 End Select
@@ -86,12 +86,12 @@ Partial Public Class MainForm
                                       False,
                                       10000,
                                       True)
-            Dim ReadStreamtText As StreamReader
-            ReadStreamtText = New StreamReader(Environment.GetFolderPath(
+            Dim VersionFile As StreamReader
+            VersionFile = New StreamReader(Environment.GetFolderPath(
                                                Environment.SpecialFolder.ApplicationData) & "\udpt.txt")
-            Dim NewVersion As String = ReadStreamtText.ReadLine()
-            Dim DownloadLink As String = ReadStreamtText.ReadLine()
-            ReadStreamtText.Close()
+            Dim NewVersion As String = VersionFile.ReadLine()
+            Dim DownloadLink As String = VersionFile.ReadLine()
+            VersionFile.Close()
             Dim OldVersion() As String
             Try
                 OldVersion = (ApplicationDeployment.CurrentDeployment.CurrentVersion.ToString().Split("."))
@@ -108,8 +108,8 @@ Partial Public Class MainForm
             Next
             Select Case IsNewer
                 Case Is = True
-                    callboard = MsgBox(UpdateCheckNew, 36, HintTitle)
-                    Select Case callboard = MsgBoxResult.Yes
+                    updateResponse = MsgBox(UpdateCheckNew, 36, HintTitle)
+                    Select Case updateResponse = MsgBoxResult.Yes
                         Case Is = True
                             Dim DownloadUri As Uri = Nothing
                             If Uri.TryCreate(DownloadLink, UriKind.Absolute, DownloadUri) AndAlso

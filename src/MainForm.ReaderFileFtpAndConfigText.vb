@@ -10,19 +10,19 @@ Partial Public Class MainForm
     ''' <summary>
     ''' Separator between key and value in a saved configuration
     ''' </summary>
-    Private Const MyIdentifier As String = "="
+    Private Const KeyValueSeparator As String = "="
 
     ''' <summary>
     ''' Program folders of the system, where no configuration is kept
     ''' </summary>
-    Private ReadOnly WinX As String = Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles)
-    Private ReadOnly WinX86 As String = Environment.GetFolderPath(Environment.SpecialFolder.ProgramFilesX86)
+    Private ReadOnly ProgramFilesFolder As String = Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles)
+    Private ReadOnly ProgramFilesX86Folder As String = Environment.GetFolderPath(Environment.SpecialFolder.ProgramFilesX86)
 
     ''' <summary>
     ''' The program folder this program is installed to: the x86 one on a 64 bit system
     ''' </summary>
-    Private Function GetConfigFolder(ByVal Folder As String, ByVal Folder86 As String) As String
-        If Environment.Is64BitOperatingSystem Then Return Folder86
+    Private Function GetProgramFolder(ByVal Folder As String, ByVal FolderX86 As String) As String
+        If Environment.Is64BitOperatingSystem Then Return FolderX86
         Return Folder
     End Function
 
@@ -30,22 +30,22 @@ Partial Public Class MainForm
     ''' Writes one reader section for each source that is switched on, into the reader file,
     ''' gives each source its own group and hands on to the user file
     ''' </summary>
-    Private Sub call_config_reader()
-        CCcamSetting.Close()
-        SecondarySetting = New IO.StreamWriter(ConfigPath & "oscam.server")
+    Private Sub WriteReaderFile()
+        ConfSetting.Close()
+        ServerSetting = New IO.StreamWriter(ConfigPath & "oscam.server")
         Dim i As Integer = 0
         'local reader: item 0 of the device list is CardreaderUse
         If ComboBoxCardreader0Device.SelectedIndex > 0 Then
             reader0 = True
             i += 1
             WriteReader("reader0", protocol(2), device(2), i)
-            SecondarySetting.WriteLine("caid = " & caid(ComboBoxCardreader0Device.SelectedIndex) & Chr(11))
+            ServerSetting.WriteLine("caid = " & caid(ComboBoxCardreader0Device.SelectedIndex) & Chr(11))
         End If
         If ComboBoxCardreader1Device.SelectedIndex > 0 Then
             reader1 = True
             i += 1
             WriteReader("reader1", protocol(1), device(1), i)
-            SecondarySetting.WriteLine("caid = " & caid(ComboBoxCardreader1Device.SelectedIndex) & Chr(11))
+            ServerSetting.WriteLine("caid = " & caid(ComboBoxCardreader1Device.SelectedIndex) & Chr(11))
         End If
         If ComboBoxCardreaderUSBDevice.SelectedIndex > 0 Then
             readerUSB = True
@@ -55,7 +55,7 @@ Partial Public Class MainForm
             Else
                 WriteReader("readerUSB", protocol(3), device(3), i)
             End If
-            SecondarySetting.WriteLine("caid = " & caid(ComboBoxCardreaderUSBDevice.SelectedIndex) & Chr(11))
+            ServerSetting.WriteLine("caid = " & caid(ComboBoxCardreaderUSBDevice.SelectedIndex) & Chr(11))
         End If
         'L-Lines
         If CheckBoxLLine1.Checked = True Then
@@ -84,17 +84,17 @@ Partial Public Class MainForm
             i += 1
             WriteReader("nline1", "newcamd", TextBoxNLine1Server.Text & "," & NumericUpDownNLine1PortIn.Value.ToString, i)
             WriteAccount(TextBoxNLine1User.Text, TextBoxNLine1Password.Text)
-            SecondarySetting.WriteLine("key = " & TextBoxNLine1Deskey.Text & Chr(11))
-            SecondarySetting.WriteLine("caid = " & caid(ComboBoxNLine1Provider.SelectedIndex) & Chr(11))
+            ServerSetting.WriteLine("key = " & TextBoxNLine1Deskey.Text & Chr(11))
+            ServerSetting.WriteLine("caid = " & caid(ComboBoxNLine1Provider.SelectedIndex) & Chr(11))
         End If
         If CheckBoxNLine2.Checked = True Then
             i += 1
             WriteReader("nline2", "newcamd", TextBoxNLine2Server.Text & "," & NumericUpDownNLine2PortIn.Value.ToString, i)
             WriteAccount(TextBoxNLine2User.Text, TextBoxNLine2Password.Text)
-            SecondarySetting.WriteLine("key = " & TextBoxNLine2Deskey.Text & Chr(11))
-            SecondarySetting.WriteLine("caid = " & caid(ComboBoxNLine2Provider.SelectedIndex) & Chr(11))
+            ServerSetting.WriteLine("key = " & TextBoxNLine2Deskey.Text & Chr(11))
+            ServerSetting.WriteLine("caid = " & caid(ComboBoxNLine2Provider.SelectedIndex) & Chr(11))
         End If
-        SecondarySetting.Close()
+        ServerSetting.Close()
         SaveGeneralSettings()
     End Sub
 
@@ -103,17 +103,17 @@ Partial Public Class MainForm
     ''' </summary>
     Private Sub WriteReader(ByVal Label As String, ByVal ReaderProtocol As String, ByVal ReaderDevice As String, ByVal ReaderGroup As Integer)
         group(ReaderGroup) = True
-        SecondarySetting.WriteLine("" & Chr(11))
-        SecondarySetting.WriteLine("[reader]" & Chr(11))
-        SecondarySetting.WriteLine("label = " & Label & Chr(11))
-        SecondarySetting.WriteLine("protocol = " & ReaderProtocol & Chr(11))
-        SecondarySetting.WriteLine("device = " & ReaderDevice & Chr(11))
-        SecondarySetting.WriteLine("group = " & ReaderGroup.ToString & Chr(11))
+        ServerSetting.WriteLine("" & Chr(11))
+        ServerSetting.WriteLine("[reader]" & Chr(11))
+        ServerSetting.WriteLine("label = " & Label & Chr(11))
+        ServerSetting.WriteLine("protocol = " & ReaderProtocol & Chr(11))
+        ServerSetting.WriteLine("device = " & ReaderDevice & Chr(11))
+        ServerSetting.WriteLine("group = " & ReaderGroup.ToString & Chr(11))
     End Sub
 
     Private Sub WriteAccount(ByVal User As String, ByVal Password As String)
-        SecondarySetting.WriteLine("user = " & User & Chr(11))
-        SecondarySetting.WriteLine("password = " & Password & Chr(11))
+        ServerSetting.WriteLine("user = " & User & Chr(11))
+        ServerSetting.WriteLine("password = " & Password & Chr(11))
     End Sub
 
     ''' <summary>
@@ -150,7 +150,7 @@ Partial Public Class MainForm
     ''' <summary>
     ''' Writes the configuration into a folder of its own, from where FinishConfiguration sends it to the box
     ''' </summary>
-    Private Sub output()
+    Private Sub WriteForFtp()
         ConfigPath = IO.Path.Combine(IO.Path.GetTempPath(), "oscam-ftp")
         If IO.Directory.Exists(ConfigPath) Then IO.Directory.Delete(ConfigPath, True)
         IO.Directory.CreateDirectory(ConfigPath)
@@ -165,7 +165,7 @@ Partial Public Class MainForm
     Private DefaultConfigText As String
 
     ''' <summary>
-    ''' The form's settings as lines of key, MyIdentifier and value in the order ApplySetting reads them;
+    ''' The form's settings as lines of key, KeyValueSeparator and value in the order ApplySetting reads them;
     ''' "" when the form holds what ResetToDefaults sets
     ''' </summary>
     Private Function GetConfigText() As String
@@ -213,7 +213,7 @@ Partial Public Class MainForm
             {StringLookup.cs(""), CheckBoxDVBApiAU.Checked}}
         Dim ConfigText As String = ""
         For i As Integer = 0 To Settings.GetLength(0) - 1
-            ConfigText = ConfigText & Settings(i, 0) & MyIdentifier & CStr(Settings(i, 1)) & ControlChars.Cr
+            ConfigText = ConfigText & Settings(i, 0) & KeyValueSeparator & CStr(Settings(i, 1)) & ControlChars.Cr
         Next
         Return ConfigText
     End Function

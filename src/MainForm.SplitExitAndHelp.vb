@@ -4,10 +4,10 @@ Partial Public Class MainForm
     ''' <summary>
     ''' Splits a string at the separator into its two parts, returned in an array
     ''' </summary>
-    Function SplitAtSeparator(ByVal [String] As String)
+    Function SplitAtSeparator(ByVal Line As String)
         Dim Data(2) As String
-        Data(0) = [String].Substring(0, [String].IndexOf(MyIdentifier))
-        Data(1) = [String].Substring([String].IndexOf(MyIdentifier) + 1)
+        Data(0) = Line.Substring(0, Line.IndexOf(KeyValueSeparator))
+        Data(1) = Line.Substring(Line.IndexOf(KeyValueSeparator) + 1)
         Return Data
     End Function
 

@@ -6,8 +6,8 @@ Partial Public Class MainForm
     Private WithEvents mPing As Ping
 
 #Region "Tooltipps"
-    Private Function SetTooltipsEnabled(ByVal Bool As Boolean)
-        If Bool = True Then
+    Private Function SetTooltipsEnabled(ByVal Enable As Boolean)
+        If Enable = True Then
             ToolTip.Active = True
             My.Forms.FolderSelectForm.ToolTipFolder.Active = True
             My.Forms.ChangelogForm.ToolTipChangelog.Active = True
@@ -25,7 +25,7 @@ Partial Public Class MainForm
 #End Region
 
 #Region "Cardreader and Provider"
-    Private Function PopulateSelectors(ByVal Index0Cardreader0 As Integer, ByVal Index0Cardreader1 As Integer, ByVal IndexCardreaderUSB As Integer, ByVal IndexProvider1 As Integer, ByVal IndexProvider2 As Integer)
+    Private Function PopulateSelectors(ByVal IndexCardreader0 As Integer, ByVal IndexCardreader1 As Integer, ByVal IndexCardreaderUSB As Integer, ByVal IndexProvider1 As Integer, ByVal IndexProvider2 As Integer)
         ComboBoxCardreader0Device.Items.Clear()
         ComboBoxCardreader0Device.Items.Add(CardreaderUse)
         ComboBoxCardreader0Device.Items.Add(ResourceStrings.GetString(""))
@@ -148,8 +148,8 @@ Partial Public Class MainForm
         ComboBoxCardreaderUSBDevice.Items.Add(ResourceStrings.GetString(""))
         ComboBoxCardreaderUSBDevice.Items.Add(ResourceStrings.GetString(""))
         ComboBoxCardreaderUSBDevice.Items.Add(ResourceStrings.GetString(""))
-        ComboBoxCardreader0Device.SelectedIndex = Index0Cardreader0
-        ComboBoxCardreader1Device.SelectedIndex = Index0Cardreader1
+        ComboBoxCardreader0Device.SelectedIndex = IndexCardreader0
+        ComboBoxCardreader1Device.SelectedIndex = IndexCardreader1
         ComboBoxCardreaderUSBDevice.SelectedIndex = IndexCardreaderUSB
         ComboBoxNLine1Provider.Items.Clear()
         ComboBoxNLine1Provider.Items.Add(ProviderChoose)
@@ -244,13 +244,13 @@ Partial Public Class MainForm
 #End Region
 
 #Region "Pings"
-    Public Function PingHost(ByVal TP_Host5 As String)
+    Public Function PingHost(ByVal Host As String)
         mTry += 1
         If mPing IsNot Nothing Then mPing.Dispose()
         mPing = New Ping
         mUserToken = Guid.NewGuid.ToByteArray
         mTimeOut = 1500
-        mHost = TP_Host5
+        mHost = Host
         mPing.SendAsync(mHost, mTimeOut, mUserToken)
         ToolStripProgressBar.Value += 10
         Return True

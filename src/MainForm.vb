@@ -62,7 +62,7 @@ Partial Public Class MainForm
     ''' unassigned field with any result gives False.
     ''' </summary>
     Private response As MsgBoxResult
-    Private callboard As MsgBoxResult
+    Private updateResponse As MsgBoxResult
     Private nocard As MsgBoxResult
 
 #End Region
@@ -86,8 +86,8 @@ Partial Public Class MainForm
     ''' only with Option Strict Off, and a misspelt or missing member fails at run time rather than
     ''' at build.
     ''' </summary>
-    Private CCcamSetting As Object
-    Private SecondarySetting As Object
+    Private ConfSetting As Object
+    Private ServerSetting As Object
     Private UserSetting As Object
     Private NewcamdSetting As Object
     Private CardSetting As Object
