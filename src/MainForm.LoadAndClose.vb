@@ -63,7 +63,7 @@ Partial Public Class MainForm
             ProgramVersion = Deployment.Application.ApplicationDeployment.CurrentDeployment.CurrentVersion.ToString
 
         Catch ex As Exception
-            ProgramVersion = Application.ProductVersion.ToString
+            ProgramVersion = Application.ProductVersion
 
         End Try
 

@@ -11,58 +11,30 @@ Partial Public Class MainForm
     Private Sub TimerIP_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerIP.Tick
         Select Case mSuccess
             Case Is = True
-                ToolStripProgressBar.Value = 110
+                ToolStripProgressBar.Value = ToolStripProgressBar.Maximum
                 TimerIP.Stop() : TimerIP.Enabled = False : mTry = 0
-                Dim SemicolonPosition As Integer = mIP.IndexOf(CStr(";"))
-                Dim charloc2 As Integer = 0
-                Select Case SemicolonPosition > charloc2
+                Dim SemicolonPosition As Integer = mIP.IndexOf(";")
+                Select Case SemicolonPosition > 0
                     Case Is = True
-                        MsgBox(CoolstreamIP6Found, 16, HintTitle)
+                        MsgBox(CoolstreamIP6Found, MsgBoxStyle.Critical, HintTitle)
                         ResetCursorAndProgress()
                     Case Else
                         TextBoxFTPIP.Text = mIP
-                        Dim IPParts() As String = mIP.Split(CStr("."))
+                        Dim IPParts() As String = mIP.Split(".")
                         TextBoxWebifIPStart.Text = IPParts(0) & "/" & IPParts(1) & "/" & IPParts(2) & "-" & "255"
                         TextBoxWebifIPStop.Text = IPParts(0) & "/" & IPParts(1) & "/" & IPParts(2) & "/"
-                        MsgBox(CoolstreamIP4Found, 64, HintTitle)
+                        MsgBox(CoolstreamIP4Found, MsgBoxStyle.Information, HintTitle)
                         ResetCursorAndProgress()
                 End Select
             Case Is = False
                 Select Case mTry
-                    Case Is = 1
-                        TimerIP.Stop() : TimerIP.Start()
-                        PingHost("")
-                    Case Is = 2
-                        TimerIP.Stop() : TimerIP.Start()
-                        PingHost("")
-                    Case Is = 3
-                        TimerIP.Stop() : TimerIP.Start()
-                        PingHost("")
-                    Case Is = 4
-                        TimerIP.Stop() : TimerIP.Start()
-                        PingHost("")
-                    Case Is = 5
-                        TimerIP.Stop() : TimerIP.Start()
-                        PingHost("")
-                    Case Is = 6
-                        TimerIP.Stop() : TimerIP.Start()
-                        PingHost("")
-                    Case Is = 7
-                        TimerIP.Stop() : TimerIP.Start()
-                        PingHost("")
-                    Case Is = 8
-                        TimerIP.Stop() : TimerIP.Start()
-                        PingHost("")
-                    Case Is = 9
-                        TimerIP.Stop() : TimerIP.Start()
-                        PingHost("")
-                    Case Is = 10
+                    Case 1 To 10
                         TimerIP.Stop() : TimerIP.Start()
                         PingHost("")
                     Case Else
-                        ToolStripProgressBar.Value = 110
+                        ToolStripProgressBar.Value = ToolStripProgressBar.Maximum
                         TimerIP.Stop() : TimerIP.Enabled = False : mTry = 0
-                        MsgBox(CoolstreamIP4NotFound, 16, HintTitle)
+                        MsgBox(CoolstreamIP4NotFound, MsgBoxStyle.Critical, HintTitle)
                         ResetCursorAndProgress()
                         Exit Select
                 End Select
@@ -96,7 +68,7 @@ Partial Public Class MainForm
             Try
                 OldVersion = (ApplicationDeployment.CurrentDeployment.CurrentVersion.ToString().Split("."))
             Catch ex As Exception
-                OldVersion = (Application.ProductVersion.ToString().Split("."))
+                OldVersion = (Application.ProductVersion.Split("."))
             End Try
             Dim NewVersionArray As String() = NewVersion.Split(".")
             Dim IsNewer As Boolean = False
@@ -108,7 +80,7 @@ Partial Public Class MainForm
             Next
             Select Case IsNewer
                 Case Is = True
-                    updateResponse = MsgBox(UpdateCheckNew, 36, HintTitle)
+                    updateResponse = MsgBox(UpdateCheckNew, MsgBoxStyle.Question + MsgBoxStyle.YesNo, HintTitle)
                     Select Case updateResponse = MsgBoxResult.Yes
                         Case Is = True
                             Dim DownloadUri As Uri = Nothing
@@ -118,10 +90,10 @@ Partial Public Class MainForm
                             End If
                     End Select
                 Case Else
-                    MsgBox(UpdateCheckOld, 64, HintTitle)
+                    MsgBox(UpdateCheckOld, MsgBoxStyle.Information, HintTitle)
             End Select
         Catch ex As Exception
-            MsgBox(UpdateNoServer, 48, HintTitle)
+            MsgBox(UpdateNoServer, MsgBoxStyle.Exclamation, HintTitle)
         End Try
         PictureBoxUpdate.Cursor = Cursors.Hand : Cursor = Cursors.Default
     End Sub
@@ -156,12 +128,12 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub NeueKonfigurationToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NeueKonfigurationToolStripMenuItem.Click
-        Dim ConfigText As String = CStr(GetConfigText())
+        Dim ConfigText As String = GetConfigText()
         Select Case ConfigText = ""
             Case Is = True
                 Call ResetToDefaults()
             Case Else
-                Select Case MsgBox(NewChanges, 4, HintTitle) = MsgBoxResult.No
+                Select Case MsgBox(NewChanges, MsgBoxStyle.YesNo, HintTitle) = MsgBoxResult.No
                     Case Is = False
                         Call ResetToDefaults()
                 End Select
@@ -180,7 +152,7 @@ Partial Public Class MainForm
                     If ApplySetting(MyFileStreamReader.ReadLine(), linenumber) = False Then
                         Select Case linenumber < 5
                             Case Is = True
-                                MsgBox(LoadErrorText, 16, HintTitle)
+                                MsgBox(LoadErrorText, MsgBoxStyle.Critical, HintTitle)
                                 MyFileStreamReader.Close() : MyFileStream.Close()
                                 Exit Sub
                             Case Else
@@ -193,19 +165,19 @@ Partial Public Class MainForm
                 MyFileStreamReader.Close() : MyFileStream.Close()
                 Select Case LoadError = ""
                     Case Is = False
-                        MsgBox(LoadPartial & ControlChars.Cr & ControlChars.Cr & LoadError, 48, HintTitle)
+                        MsgBox(LoadPartial & ControlChars.Cr & ControlChars.Cr & LoadError, MsgBoxStyle.Exclamation, HintTitle)
                     Case Else
-                        MsgBox(LoadOK, 64, HintTitle)
+                        MsgBox(LoadOK, MsgBoxStyle.Information, HintTitle)
                 End Select
         End Select
         LoadActive = "0"
     End Sub
 
     Private Sub KonfigurationSichernToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KonfigurationSichernToolStripMenuItem.Click
-        Dim ConfigText As String = CStr(GetConfigText())
+        Dim ConfigText As String = GetConfigText()
         Select Case ConfigText = ""
             Case Is = True
-                MsgBox(SaveNothing, 48, HintTitle)
+                MsgBox(SaveNothing, MsgBoxStyle.Exclamation, HintTitle)
             Case Else
                 Select Case SaveFileDialogConfig.ShowDialog()
                     Case Is = DialogResult.OK
@@ -218,7 +190,7 @@ Partial Public Class MainForm
                                 MyFileStreamWriter.Write(FileString)
                                 MyFileStreamWriter.Write(ConfigText)
                                 MyFileStreamWriter.Close() : MyFileStream.Close()
-                                MsgBox(SaveOK, 64, HintTitle)
+                                MsgBox(SaveOK, MsgBoxStyle.Information, HintTitle)
                                 Me.Focus()
                         End Select
                 End Select

@@ -7,17 +7,17 @@ Partial Public Class MainForm
     ''' <summary>
     ''' Deklarierung der Variablen
     ''' </summary>
-    Public ConfigPath As String = CStr(vbNullString)
+    Public ConfigPath As String = vbNullString
 
-    Private Programlanguage As String = CStr(vbNullString)
+    Private Programlanguage As String = vbNullString
 
-    Private reader0 As Boolean = CBool(False)
+    Private reader0 As Boolean = False
 
-    Private reader1 As Boolean = CBool(False)
+    Private reader1 As Boolean = False
 
-    Private readerUSB As Boolean = CBool(False)
+    Private readerUSB As Boolean = False
 
-    Private CurrentText As String = CStr(vbNullString)
+    Private CurrentText As String = vbNullString
 
     ''' <summary>
     ''' VB bounds are upper indices, so card and caid hold 43 entries (0 to 42), device and protocol
@@ -29,15 +29,11 @@ Partial Public Class MainForm
 
     Private group(10) As Boolean
 
-    Private betatunnel As Boolean = CBool(False)
+    Private betatunnel As Boolean = False
 
     Private LoadActive As String = "lŮ"
 
-    Private _currentIp As String = CStr(vbNullString)
-
-    Private mSuccess As Boolean = CBool(False)
-
-    Private _retryCount As Integer = 0
+    Private mSuccess As Boolean = False
 
     Public Sub New()
         InitializeComponent()
@@ -56,4 +52,4 @@ Partial Public Class MainForm
         End Try
     End Sub
 
-    End Class
+End Class

@@ -21,8 +21,7 @@ Public Class SplashForm
         Me.Hide()
 
         '' Initialisiert OSCAM
-        Dim Form As MainForm = My.Forms.MainForm
-        Form.Show()
+        My.Forms.MainForm.Show()
 
     End Sub
 
