@@ -1510,7 +1510,7 @@ Partial Class MainForm
         'PictureBoxGerman
         '
         Me.PictureBoxGerman.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.PictureBoxGerman.Image = My.Resources.ImageResources.Germyn_icon
+        Me.PictureBoxGerman.Image = My.Resources.ImageResources.German_icon
         resources.ApplyResources(Me.PictureBoxGerman, "PictureBoxGerman")
         Me.PictureBoxGerman.Name = "PictureBoxGerman"
         Me.PictureBoxGerman.TabStop = False

@@ -79,9 +79,9 @@ Namespace My.Resources
             End Get
         End Property
 
-        Friend ReadOnly Property Germyn_icon() As Global.System.Drawing.Bitmap
+        Friend ReadOnly Property German_icon() As Global.System.Drawing.Bitmap
             Get
-                Return CType(ResourceManager.GetObject("Germyn_icon", Nothing), Global.System.Drawing.Bitmap)
+                Return CType(ResourceManager.GetObject("German_icon", Nothing), Global.System.Drawing.Bitmap)
             End Get
         End Property
 
